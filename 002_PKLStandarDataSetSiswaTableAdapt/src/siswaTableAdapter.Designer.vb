@@ -1,0 +1,185 @@
+
+'''<summary>
+'''Represents the connection and commands used to retrieve and save data.
+'''</summary>
+<Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.ComponentModel.DataObjectAttribute(true),  _
+ Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+    ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+Public Class siswaTableAdapter
+    Inherits Global.System.ComponentModel.Component
+    
+    Private WithEvents _adapter As Global.MySql.Data.MySqlClient.MySqlDataAdapter
+    
+    Private _connection As Global.MySql.Data.MySqlClient.MySqlConnection
+    
+    Private _transaction As Global.MySql.Data.MySqlClient.MySqlTransaction
+    
+    Private _commandCollection() As Global.MySql.Data.MySqlClient.MySqlCommand
+    
+    Private _clearBeforeFill As Boolean
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.ClearBeforeFill = true
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Friend ReadOnly Property Adapter() As Global.MySql.Data.MySqlClient.MySqlDataAdapter
+        Get
+            If (Me._adapter Is Nothing) Then
+                Me.InitAdapter
+            End If
+            Return Me._adapter
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Property Connection() As Global.MySql.Data.MySqlClient.MySqlConnection
+        Get
+            If (Me._connection Is Nothing) Then
+                Me.InitConnection
+            End If
+            Return Me._connection
+        End Get
+        Set
+            Me._connection = value
+            If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                Me.Adapter.InsertCommand.Connection = value
+            End If
+            If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                Me.Adapter.DeleteCommand.Connection = value
+            End If
+            If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                Me.Adapter.UpdateCommand.Connection = value
+            End If
+            Dim i As Integer = 0
+            Do While (i < Me.CommandCollection.Length)
+                If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                    CType(Me.CommandCollection(i),Global.MySql.Data.MySqlClient.MySqlCommand).Connection = value
+                End If
+                i = (i + 1)
+            Loop
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Property Transaction() As Global.MySql.Data.MySqlClient.MySqlTransaction
+        Get
+            Return Me._transaction
+        End Get
+        Set
+            Me._transaction = value
+            Dim i As Integer = 0
+            Do While (i < Me.CommandCollection.Length)
+                Me.CommandCollection(i).Transaction = Me._transaction
+                i = (i + 1)
+            Loop
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                Me.Adapter.DeleteCommand.Transaction = Me._transaction
+            End If
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                Me.Adapter.InsertCommand.Transaction = Me._transaction
+            End If
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                Me.Adapter.UpdateCommand.Transaction = Me._transaction
+            End If
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected ReadOnly Property CommandCollection() As Global.MySql.Data.MySqlClient.MySqlCommand()
+        Get
+            If (Me._commandCollection Is Nothing) Then
+                Me.InitCommandCollection
+            End If
+            Return Me._commandCollection
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Property ClearBeforeFill() As Boolean
+        Get
+            Return Me._clearBeforeFill
+        End Get
+        Set
+            Me._clearBeforeFill = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitAdapter()
+        Me._adapter = New Global.MySql.Data.MySqlClient.MySqlDataAdapter()
+        Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+        tableMapping.SourceTable = "Table"
+        tableMapping.DataSetTable = "siswa"
+        tableMapping.ColumnMappings.Add("nis", "nis")
+        tableMapping.ColumnMappings.Add("nama", "nama")
+        tableMapping.ColumnMappings.Add("jenis_kelamin", "jenis_kelamin")
+        tableMapping.ColumnMappings.Add("tgl_lahir", "tgl_lahir")
+        tableMapping.ColumnMappings.Add("kode_daftar", "kode_daftar")
+        tableMapping.ColumnMappings.Add("avg_un", "avg_un")
+        tableMapping.ColumnMappings.Add("asal_SMP", "asal_SMP")
+        tableMapping.ColumnMappings.Add("gambar", "gambar")
+        tableMapping.ColumnMappings.Add("tgl_daftar", "tgl_daftar")
+        tableMapping.ColumnMappings.Add("jurusan", "jurusan")
+        Me._adapter.TableMappings.Add(tableMapping)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitConnection()
+        Me._connection = New Global.MySql.Data.MySqlClient.MySqlConnection()
+        Me._connection.ConnectionString = My.MySettings.Default.pendaftaranConnectionString
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(0) {}
+        Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
+        Me._commandCollection(0).Connection = Me.Connection
+        Me._commandCollection(0).CommandText = "SELECT        siswa.nis, siswa.nama, siswa.jenis_kelamin, siswa.tgl_lahir, siswa.ko"& _ 
+            "de_daftar, nilai.avg_un, siswa.asal_SMP, siswa.gambar, siswa.tgl_daftar, siswa.ju"& _ 
+            "rusan"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            siswa INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         nilai ON sisw"& _ 
+            "a.nis = nilai.nis"
+        Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+    Public Overloads Overridable Function Fill(ByVal dataTable As DataSetSiswa.siswaDataTable) As Integer
+        Me.Adapter.SelectCommand = Me.CommandCollection(0)
+        If (Me.ClearBeforeFill = true) Then
+            dataTable.Clear
+        End If
+        Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+        Return returnValue
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+    Public Overloads Overridable Function GetData() As DataSetSiswa.siswaDataTable
+        Me.Adapter.SelectCommand = Me.CommandCollection(0)
+        Dim dataTable As DataSetSiswa.siswaDataTable = New DataSetSiswa.siswaDataTable()
+        Me.Adapter.Fill(dataTable)
+        Return dataTable
+    End Function
+End Class
