@@ -179,7 +179,7 @@ Namespace DataSetReportUserTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.MySql.Data.MySqlClient.MySqlConnection()
-            Me._connection.ConnectionString = My.MySettings.Default.pendaftaranConnectionString
+            Me._connection.ConnectionString = Global.PKL_Standar.My.MySettings.Default.pendaftaranConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
