@@ -1,0 +1,10 @@
+#!/usr/bin/env bash
+# Starts the program: MariaDB (the schema is loaded when the database is missing), then
+# PKLStandar.exe under Mono from the build output, built first if need be.
+set -euo pipefail
+cd "$(dirname "$0")"
+database/setup.sh pendaftaran
+out=006_PKLStandar/src/bin/Debug/net48
+[ -f "$out/PKLStandar.exe" ] || dotnet build 006_PKLStandar/src/PKLStandar.vbproj
+cd "$out"
+MONO_IOMAP=all exec mono PKLStandar.exe
