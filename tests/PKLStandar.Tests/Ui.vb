@@ -1,0 +1,120 @@
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+Imports MySql.Data.MySqlClient
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's forms on one UI thread with its own message loop, as the program runs them,
+''' and answers the message boxes they show: each dialog is recorded in Shown and closed with the
+''' next queued answer (OK when none is queued).
+''' </summary>
+Public Module Ui
+    Public ReadOnly Shown As New List(Of String)
+    Public ReadOnly Answers As New Queue(Of DialogResult)
+    Private Marshal As Control
+    Private ReadOnly Ready As New ManualResetEvent(False)
+
+    Private Sub Start()
+        Dim UiThread As New Thread(
+            Sub()
+                Marshal = New Control()
+                Marshal.CreateControl()
+                Dim Watch As New Windows.Forms.Timer With {.Interval = 100}
+                AddHandler Watch.Tick, AddressOf AnswerDialogs
+                Watch.Start()
+                Ready.Set()
+                Application.Run()
+            End Sub)
+        UiThread.SetApartmentState(ApartmentState.STA)
+        UiThread.IsBackground = True
+        UiThread.Start()
+        Ready.WaitOne()
+    End Sub
+
+    ''' <summary>Runs an action on the UI thread and waits for it; its exception is thrown here.</summary>
+    Public Sub Run(ByVal action As Action)
+        SyncLock Shown
+            If Marshal Is Nothing Then Start()
+        End SyncLock
+        Dim Failure As ExceptionDispatchInfo = Nothing
+        Marshal.Invoke(Sub()
+                           Try
+                               action()
+                           Catch ex As Exception
+                               Failure = ExceptionDispatchInfo.Capture(ex)
+                           End Try
+                       End Sub)
+        If Failure IsNot Nothing Then Failure.Throw()
+    End Sub
+
+    Public Function Run(Of T)(ByVal func As Func(Of T)) As T
+        Dim Result As T
+        Run(Sub() Result = func())
+        Return Result
+    End Function
+
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Dialog.GetType().Name <> "MessageBoxForm" Then Continue For
+            Dim TextField = Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Shown.Add(Dialog.Text & ": " & CStr(TextField.GetValue(Dialog)))
+            Dialog.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+        Next
+    End Sub
+
+    ''' <summary>The program's default form instances, as its own code names them.</summary>
+    Friend ReadOnly Property Forms As PKL_Standar.My.MyProject.MyForms
+        Get
+            Return PKL_Standar.My.MyProject.Forms
+        End Get
+    End Property
+End Module
+
+''' <summary>
+''' The test database: the program's schema loaded fresh into pendaftaran_test, which the program's
+''' settings then name.
+''' </summary>
+Public Module Db
+    Public Const Name As String = "pendaftaran_test"
+    Private ReadOnly SchemaFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "database", "pendaftaran.sql")
+
+    Public Function Connect(Optional ByVal database As String = Name) As MySqlConnection
+        Dim Conn As New MySqlConnection("server=localhost;user id=root;password=;database=" & database & ";Convert Zero Datetime=True")
+        Conn.Open()
+        Return Conn
+    End Function
+
+    ''' <summary>Empties the test database and points the program at it, logged out.</summary>
+    Public Sub Reset()
+        Ui.Run(Sub()
+                   For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                       Open.Dispose()
+                   Next
+                   PKL_Standar.MySQL.MySqlConn.Close()
+               End Sub)
+        Using Conn = Connect("mysql")
+            Using Cmd As New MySqlCommand("DROP DATABASE IF EXISTS " & Name & "; CREATE DATABASE " & Name & "; USE " & Name & ";" & IO.File.ReadAllText(SchemaFile), Conn)
+                Cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        PKL_Standar.My.MySettings.Default.Reload()
+        PKL_Standar.My.MySettings.Default.NamaDatabase = Name
+        Ui.Shown.Clear()
+        Ui.Answers.Clear()
+    End Sub
+
+    Public Function Scalar(ByVal sql As String) As Object
+        Using Conn = Connect(), Cmd As New MySqlCommand(sql, Conn)
+            Return Cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Public Function Rows(ByVal sql As String) As DataTable
+        Dim Table As New DataTable
+        Using Conn = Connect(), Adapter As New MySqlDataAdapter(sql, Conn)
+            Adapter.Fill(Table)
+        End Using
+        Return Table
+    End Function
+End Module
