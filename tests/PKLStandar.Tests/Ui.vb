@@ -7,7 +7,7 @@ Imports MySql.Data.MySqlClient
 ''' <summary>
 ''' Runs the program's forms on one UI thread with its own message loop, as the program runs them,
 ''' and answers the message boxes they show: each dialog is recorded in Shown and closed with the
-''' next queued answer (OK when none is queued).
+''' next queued answer (OK when none is queued). An exception no handler caught is recorded too.
 ''' </summary>
 Public Module Ui
     Public ReadOnly Shown As New List(Of String)
@@ -18,6 +18,8 @@ Public Module Ui
     Private Sub Start()
         Dim UiThread As New Thread(
             Sub()
+                Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
+                AddHandler Application.ThreadException, Sub(s, e) Shown.Add("Unhandled: " & e.Exception.Message)
                 Marshal = New Control()
                 Marshal.CreateControl()
                 Dim Watch As New Windows.Forms.Timer With {.Interval = 100}
