@@ -155,7 +155,7 @@ Public Class siswaTableAdapter
         Me._commandCollection(0).CommandText = "SELECT        siswa.nis, siswa.nama, siswa.jenis_kelamin, siswa.tgl_lahir, siswa.ko"& _ 
             "de_daftar, nilai.avg_un, siswa.asal_SMP, siswa.gambar, siswa.tgl_daftar, siswa.ju"& _ 
             "rusan"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            siswa INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         nilai ON sisw"& _ 
-            "a.nis = nilai.nis"
+            "a.kode_daftar = nilai.kode_daftar"
         Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
     End Sub
     

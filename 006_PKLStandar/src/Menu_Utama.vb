@@ -54,10 +54,12 @@ Public Class Menu_Utama
                     Dim Akses As String = MySqlDr.Item("user_akses")
                     TxtHakAksesUser.Title = Akses
                     If Akses = "Administrator" Then
+                        My.Settings.Admin = True
                         CmdSeting.Enabled = True
                         CmdLaporanUser.Enabled = True
                         CmdUser.Enabled = True
                     Else
+                        My.Settings.Admin = False
                         CmdSeting.Enabled = False
                         CmdLaporanUser.Enabled = False
                         CmdUser.Enabled = False

@@ -322,7 +322,7 @@ Partial Public Class Pendaftaran
     End Sub
     ''' <summary>
     ''' Takes the higher of two suffixes: the highest code stored in prestasi and the last code in
-    ''' TabelPrestasi. If the database is higher it rebuilds from the database, otherwise it
+    ''' TabelPrestasi. If the database is not lower it rebuilds from the database, otherwise it
     ''' continues from the list. With an empty list KodeKonseling stays 0.
     ''' </summary>
     Private Sub SwicthKode()
@@ -343,8 +343,9 @@ Partial Public Class Pendaftaran
             If MySqlDr.Read Then
                 CountAkhir = MySqlDr("Akhir").ToString()
                 splitdata = CountAkhir.Split("-")
-                ' The text suffix is converted to Integer here, so "0012" compares as 12.
-                Akhir = splitdata(UBound(splitdata)).ToString()
+                ' The text suffix is converted to a number here, so "0012" compares as 12 and an
+                ' empty table (Max is NULL) as 0.
+                Akhir = Val(splitdata(UBound(splitdata)))
 
             End If
             MySqlDr.Close()
@@ -357,7 +358,7 @@ Partial Public Class Pendaftaran
             splitcount = akhirCount.Split("-")
             KodeKonseling = splitcount(UBound(splitcount))
         End If
-        If Akhir > KodeKonseling Then
+        If Akhir >= KodeKonseling Then
             KodePrestasi()
         Else
             TempKodePrestasi()

@@ -105,7 +105,7 @@ Partial Public Class Pendaftaran
                 txtNamaSiswa.Text = .SubItems(2).Text
                 txtAlamatSiswa.Text = .SubItems(3).Text
                 ComboJurusan.Text = .SubItems(5).Text
-                DateTglLahir.Text = .SubItems(6).Text
+                DateTglLahir.Value = .SubItems(6).Text
                 txtAsalSekolah.Text = .SubItems(7).Text
                 If .SubItems(4).Text = "Laki-laki" Then
                     OptPria.Checked = True

@@ -354,11 +354,6 @@ Partial Public Class Pendaftaran
                                                                                     ' failure through its own message.
                                                                                     MessageBox.Show("Data siswa " & txtNamaSiswa.Text & " tersimpan !", "Informasi !", MessageBoxButtons.OK, MessageBoxIcon.Information)
                                                                                     Call IsiTabelSiswa()
-                                                                                    ' The achievement loop below reads
-                                                                                    ' txtKodePendaftaran.Text after IsiTabelSiswa and
-                                                                                    ' KodeOto have run. Its rows therefore carry
-                                                                                    ' whatever code the box holds at that point.
-                                                                                    Call KodeOto()
                                                                                     ' An empty achievements list writes nothing and does
                                                                                     ' not call IsiPrestasi.
                                                                                     If TabelPrestasi.Items.Count > 0 Then
@@ -387,6 +382,9 @@ Partial Public Class Pendaftaran
                                                                                         Next
                                                                                         Call IsiPrestasi()
                                                                                     End If
+                                                                                    ' The next code is made only after the achievements
+                                                                                    ' above are stored under this student's code.
+                                                                                    Call KodeOto()
                                                                                 Else
                                                                                     MessageBox.Show("Harap Mengisi Alamat Ibu !", "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                                                                                     txt_alm_ibu.Focus()

@@ -100,7 +100,7 @@ Partial Class Pendaftaran
                 If (CheckCopyIjazah.Checked = True) Then CopyIjazah = "Telah di kumpulkan" Else CopyIjazah = "Belum di kumpulkan"
                 If (CheckCopyKK.Checked = True) Then FCopyKK = "Telah di kumpulkan" Else FCopyKK = "Belum di kumpulkan"
                 If (CheckSKHUN.Checked = True) Then FCopySKHUN = "Telah di kumpulkan" Else FCopySKHUN = "Belum di kumpulkan"
-                If (CheckRegistrasi.Checked = True) Then SetBiayaDaftar = "Telah di bayar" Else SetBiayaDaftar = "Belum di kumpulkan"
+                If (CheckRegistrasi.Checked = True) Then SetBiayaDaftar = "Telah di bayar" Else SetBiayaDaftar = "Belum di bayar"
                 If (CheckFoto.Checked = True) Then SetFotoSiswa = "Telah di kumpulkan" Else SetFotoSiswa = "Belum di kumpulkan"
 
                 ' Applicants whose average reaches the configured threshold are recorded as

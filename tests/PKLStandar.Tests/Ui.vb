@@ -56,6 +56,18 @@ Public Module Ui
         Return Result
     End Function
 
+    ''' <summary>Raises a control's Click event, as a mouse click on it does.</summary>
+    Public Sub Click(ByVal target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Sends a typed character to a control; True when its handlers refuse it.</summary>
+    Public Function KeyRefused(ByVal target As Control, ByVal key As Char) As Boolean
+        Dim Press As New KeyPressEventArgs(key)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Press})
+        Return Press.Handled
+    End Function
+
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Dialog.GetType().Name <> "MessageBoxForm" Then Continue For
@@ -104,6 +116,10 @@ Public Module Db
         PKL_Standar.My.MySettings.Default.NamaDatabase = Name
         Ui.Shown.Clear()
         Ui.Answers.Clear()
+    End Sub
+
+    Public Sub Execute(ByVal sql As String)
+        Scalar(sql)
     End Sub
 
     Public Function Scalar(ByVal sql As String) As Object
