@@ -73,7 +73,7 @@ CREATE TABLE other (
   TahunAjaran int NOT NULL PRIMARY KEY,
   NamaKepalaSekolah varchar(100) NOT NULL DEFAULT '',
   NamaKetuaPanitia varchar(100) NOT NULL DEFAULT '',
-  BiayaPendaftaran int,
+  BiayaPendaftaran int NOT NULL DEFAULT 0,
   BiayaTerbilang varchar(255) NOT NULL DEFAULT '',
   LogoSekolah longblob NULL
 );

@@ -42,7 +42,8 @@ Public Class Seting
             MySqlCmd.CommandText = "SELECT Max(IdJurusan) as Akhir from jurusan"
             MySqlCmd.Connection = MySqlConn
             MySqlDr = MySqlCmd.ExecuteReader()
-            If MySqlDr.Read() = True Then
+            ' An empty table gives one row whose Max is NULL, and numbering starts at JRS-0001.
+            If MySqlDr.Read() = True AndAlso Not IsDBNull(MySqlDr("akhir")) Then
                 Nomor = MySqlDr("akhir")
                 List = Nomor.Split("-")
                 Akhir = List(UBound(List))

@@ -347,7 +347,7 @@ Public Class User
         End Try
     End Sub
 
-    Private Sub txt_cari_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt_cari_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_cari.TextChanged
 
         If Combo_cari.Text = "User Name" Then
             StrSQL = "select * from user where nama_user like @cari"

@@ -38,6 +38,7 @@ Public Class PendaftaranTests
         f.OptWanita.Checked = True
         If pindahan Then
             f.OptSiswaPindahan.PerformClick()
+            Ui.Settle(f.TimerBukaPindahan)
             f.txtAsalSMAPindahan.Text = "SMA 2 Pati"
             f.ComboKelas.Text = "Kelas XI"
             f.txtAlamatAsalPindahan.Text = "Pati"
@@ -78,11 +79,7 @@ Public Class PendaftaranTests
     End Sub
 
     Private Shared Sub SelectStudent(ByVal f As Pendaftaran, ByVal kode As String)
-        Ui.Run(Sub()
-                   f.tabel_siswa.SelectedItems.Clear()
-                   f.tabel_siswa.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = kode).Selected = True
-                   Ui.Click(f.tabel_siswa)
-               End Sub)
+        Ui.Run(Sub() Ui.ClickRow(f.tabel_siswa, kode))
     End Sub
 
     <Fact>
@@ -279,11 +276,8 @@ Public Class PendaftaranTests
                    Assert.False(f.TxtSyaratDiterima.Enabled)
                    f.TabMenu.ActiveTabPage = f.TabDataSiswa
                    f.OptSiswaPindahan.PerformClick()
+                   Ui.Settle(f.TimerBukaPindahan)
                End Sub)
-        Dim Deadline = Now.AddSeconds(10)
-        Do While Ui.Run(Function() f.Panel_Pindahan.Location.X) < 510 AndAlso Now < Deadline
-            Threading.Thread.Sleep(100)
-        Loop
         Assert.InRange(Ui.Run(Function() f.Panel_Pindahan.Location.X), 510, 515)
         SelectStudent(f, "KD-PSB-0001")
         Ui.Run(Sub()

@@ -19,7 +19,7 @@ Public Module Ui
         Dim UiThread As New Thread(
             Sub()
                 Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
-                AddHandler Application.ThreadException, Sub(s, e) Shown.Add("Unhandled: " & e.Exception.Message)
+                AddHandler Application.ThreadException, Sub(s, e) Shown.Add("Unhandled: " & e.Exception.ToString())
                 Marshal = New Control()
                 Marshal.CreateControl()
                 Dim Watch As New Windows.Forms.Timer With {.Interval = 100}
@@ -68,6 +68,31 @@ Public Module Ui
         Return Press.Handled
     End Function
 
+    ''' <summary>Raises a control's LostFocus event, as leaving it does.</summary>
+    Public Sub Leave(ByVal target As Control)
+        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Selects the list row whose first column holds the text, and clicks it.</summary>
+    Public Sub ClickRow(ByVal list As ListView, ByVal text As String)
+        list.SelectedItems.Clear()
+        list.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = text).Selected = True
+        Click(list)
+    End Sub
+
+    ''' <summary>The first column of every row of a list.</summary>
+    Public Function Rows(ByVal list As ListView) As String()
+        Return list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+    End Function
+
+    ''' <summary>Lets the UI run until a timer's animation has stopped itself.</summary>
+    Public Sub Settle(ByVal timer As Windows.Forms.Timer)
+        Do While timer.Enabled
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Dialog.GetType().Name <> "MessageBoxForm" Then Continue For
@@ -112,7 +137,7 @@ Public Module Db
                 Cmd.ExecuteNonQuery()
             End Using
         End Using
-        PKL_Standar.My.MySettings.Default.Reload()
+        PKL_Standar.My.MySettings.Default.Reset()
         PKL_Standar.My.MySettings.Default.NamaDatabase = Name
         Ui.Shown.Clear()
         Ui.Answers.Clear()
