@@ -129,14 +129,13 @@ Public Class Chart
         'berdasarkan nilai
 
         ChartNilai.Series("Nilai").Points.Clear()
-        ' Expects nilai to have rows; on an empty table every AVG is NULL, and CInt of DBNull
-        ' throws.
+        ' On an empty nilai table every AVG is NULL, and the averages are left out.
         MySQL.StrSQL = "select avg(mtk) as avg_mtk ,avg(ipa) as avg_ipa ,avg(ips) as avg_ips ,avg(b_ind) as avg_bi , avg(b_eng) as avg_b_eng from nilai"
         MySQL.MySqlCmd.CommandText = MySQL.StrSQL
         MySQL.MySqlCmd.Connection = MySQL.MySqlConn
 
         MySQL.MySqlDr = MySQL.MySqlCmd.ExecuteReader
-        If MySQL.MySqlDr.Read Then
+        If MySQL.MySqlDr.Read AndAlso Not IsDBNull(MySQL.MySqlDr("avg_mtk")) Then
             ChartNilai.Series("Nilai").Points.AddXY("MTK", MySQL.MySqlDr("avg_mtk"))
             ChartNilai.Series("Nilai").Points.AddXY("B.Ind", MySQL.MySqlDr("avg_bi"))
             ChartNilai.Series("Nilai").Points.AddXY("B.Eng", MySQL.MySqlDr("avg_b_eng"))
