@@ -109,15 +109,23 @@ Namespace Qios.DevSuite.Components
         End Sub
     End Class
 
-    ''' <summary>An item shown as a flat button.</summary>
+    ''' <summary>An item shown as a flat button that, like a drawn ribbon item, never takes the focus.</summary>
     Public Class QCompositeMenuItem
         Inherits QCompositeItem
 
         Public Sub New()
-            MyBase.New(New Button With {.FlatStyle = FlatStyle.Flat, .AutoSize = True, .MinimumSize = New Size(90, 24)})
+            MyBase.New(New ItemButton With {.FlatStyle = FlatStyle.Flat, .AutoSize = True, .MinimumSize = New Size(90, 24)})
             DirectCast(View, Button).FlatAppearance.BorderSize = 0
             AddHandler View.Click, Sub() Activate()
         End Sub
+
+        Private Class ItemButton
+            Inherits Button
+
+            Public Sub New()
+                SetStyle(ControlStyles.Selectable, False)
+            End Sub
+        End Class
     End Class
 
     Public Class QCompositeButton
