@@ -103,4 +103,4 @@ SELECT siswa.kode_daftar, siswa.nis, siswa.nama, siswa.alamat, siswa.jenis_kelam
 FROM siswa INNER JOIN other ON other.TahunAjaran = siswa.tahun_ajaran;
 
 INSERT INTO user (id_user, nama_user, password, user_akses) VALUES ('USR-PSB-0001', 'ADMIN', 'ADMIN', 'Administrator');
-INSERT INTO other (TahunAjaran) VALUES (2011);
+INSERT INTO other (TahunAjaran, LogoSekolah) VALUES (2011, '');

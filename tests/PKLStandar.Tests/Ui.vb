@@ -19,7 +19,7 @@ Public Module Ui
         Dim UiThread As New Thread(
             Sub()
                 Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
-                AddHandler Application.ThreadException, Sub(s, e) Shown.Add("Unhandled: " & e.Exception.ToString())
+                AddHandler Application.ThreadException, AddressOf Unhandled
                 Marshal = New Control()
                 Marshal.CreateControl()
                 Dim Watch As New Windows.Forms.Timer With {.Interval = 100}
@@ -93,6 +93,15 @@ Public Module Ui
         Loop
     End Sub
 
+    ''' <summary>
+    ''' Records an exception no handler caught. Mono's X11 driver can still deliver a mouse move to a
+    ''' control of a screen that was just closed under the pointer; that one is its own, and skipped.
+    ''' </summary>
+    Private Sub Unhandled(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
+        If TypeOf e.Exception Is ObjectDisposedException AndAlso e.Exception.StackTrace.Contains("WmMouseMove") Then Return
+        Shown.Add("Unhandled: " & e.Exception.ToString())
+    End Sub
+
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Dialog.GetType().Name <> "MessageBoxForm" Then Continue For
@@ -111,11 +120,11 @@ Public Module Ui
 End Module
 
 ''' <summary>
-''' The test database: the program's schema loaded fresh into pendaftaran_test, which the program's
-''' settings then name.
+''' The test database is the one the program and its TableAdapters name by default, pendaftaran:
+''' each test loads the program's schema into it afresh.
 ''' </summary>
 Public Module Db
-    Public Const Name As String = "pendaftaran_test"
+    Public Const Name As String = "pendaftaran"
     Private ReadOnly SchemaFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "database", "pendaftaran.sql")
 
     Public Function Connect(Optional ByVal database As String = Name) As MySqlConnection
@@ -124,7 +133,7 @@ Public Module Db
         Return Conn
     End Function
 
-    ''' <summary>Empties the test database and points the program at it, logged out.</summary>
+    ''' <summary>Empties the database and starts the program's settings from their defaults, logged out.</summary>
     Public Sub Reset()
         Ui.Run(Sub()
                    For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToList()
@@ -138,7 +147,6 @@ Public Module Db
             End Using
         End Using
         PKL_Standar.My.MySettings.Default.Reset()
-        PKL_Standar.My.MySettings.Default.NamaDatabase = Name
         Ui.Shown.Clear()
         Ui.Answers.Clear()
     End Sub

@@ -1,0 +1,60 @@
+Imports PKL_Standar
+
+''' <summary>The TableAdapter parts, each called as the program's public API against the test database.</summary>
+Public Class AdapterTests
+
+    Public Sub New()
+        Db.Reset()
+        Db.Execute("INSERT INTO jurusan VALUES ('JRS-0001', 'IPA')")
+        LoginTests.Login("ADMIN", "ADMIN")
+        PendaftaranTests.Register("1001", "Ani")
+        PendaftaranTests.Register("1002", "Budi", pindahan:=True)
+    End Sub
+
+    <Fact>
+    Public Sub CalonSiswaListsTheRegisteredApplicants()
+        Dim Listed = Ui.Run(Function()
+                                Ui.Forms.Menu_Utama.CmdDaftarSiswa.Activate()
+                                Return DirectCast(Ui.Forms.DaftarSiswa.TabelCalonSiswa.DataSource, DataTable)
+                            End Function)
+        Assert.Equal({"1001 Ani 82 IPA", "1002 Budi 82 IPA"}, Listed.Rows.Cast(Of DataRow)().Select(Function(r) r("nis") & " " & r("nama") & " " & r("avg_un") & " " & r("jurusan")))
+        Assert.Empty(Ui.Shown.Where(Function(m) Not m.Contains("tersimpan") AndAlso Not m.Contains("tambahan")))
+    End Sub
+
+    <Fact>
+    Public Sub PrestasiAdapterReadsInsertsUpdatesAndDeletes()
+        Dim Adapter As New DataSetPrestasiTableAdapters.prestasiTableAdapter
+        Assert.Equal(1, Adapter.Insert("KD-PTS-0009", "KD-PSB-0001", "Lomba Pidato", 2011, "Provinsi"))
+        Assert.Equal(1, Adapter.Update("KD-PSB-0001", "Lomba Pidato Bahasa", 2011, "Nasional", "KD-PTS-0009", "KD-PSB-0001", "Lomba Pidato", 2011, "Provinsi"))
+        Dim Rows = Adapter.GetData()
+        Assert.Equal(3, Rows.Rows.Count)
+        Assert.Equal("Lomba Pidato Bahasa|Nasional", Db.Scalar("SELECT CONCAT_WS('|', Nama_Prestasi, Tingkat) FROM prestasi WHERE kode_prestasi = 'KD-PTS-0009'"))
+        Assert.Equal(1, Adapter.Delete("KD-PTS-0009", "KD-PSB-0001", "Lomba Pidato Bahasa", 2011, "Nasional"))
+        Assert.Equal(2L, Db.Scalar("SELECT COUNT(*) FROM prestasi"))
+    End Sub
+
+    <Fact>
+    Public Sub LaporanSiswaAndWaliAdaptersJoinTheirTables()
+        Dim Siswa = New DataSetReportSiswaTableAdapters.LaporanSiswaTableAdapter().GetData()
+        Assert.Equal({"Ani", "Budi"}, Siswa.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("nama"))))
+        Assert.Equal("Telah di bayar", Siswa.Rows(0)("BiayaDaftar"))
+        Dim Wali = New DataSetReportWaliTableAdapters.LaporanWaliTableAdapter().GetData()
+        Assert.Equal({"Ayah Ani", "Ayah Budi"}, Wali.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("nama_ayah"))))
+    End Sub
+
+    ''' <summary>
+    ''' Parts 005 and 006 each hold a userTableAdapter under the same full name, so each is taken
+    ''' from its own assembly and called late-bound.
+    ''' </summary>
+    <Fact>
+    Public Sub UserAdaptersOfBothPartsReadAndInsert()
+        Const Name As String = "PKL_Standar.DataSetReportUserTableAdapters.userTableAdapter"
+        Dim Part005 As Object = Activator.CreateInstance(Reflection.Assembly.Load("PKLStandarDataSetReportUserTable").GetType(Name))
+        Dim Part006 As Object = Activator.CreateInstance(GetType(Menu_Utama).Assembly.GetType(Name))
+        Assert.Equal(1, Part005.Insert("USR-PSB-0002", "KASIR", "RAHASIA", "User Only", Nothing))
+        Assert.Equal(1, Part006.Insert("USR-PSB-0003", "TAMU", "TAMU", "User Only", Nothing))
+        Dim Table As New DataSetReportUser.userDataTable
+        Assert.Equal(3, Part006.Fill(Table))
+        Assert.Equal({"ADMIN", "KASIR", "TAMU"}, CType(Part005.GetData(), DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("nama_user"))))
+    End Sub
+End Class
