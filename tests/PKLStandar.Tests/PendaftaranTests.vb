@@ -72,10 +72,11 @@ Public Class PendaftaranTests
         f.BoxFoto.Image = Photo()
     End Sub
 
-    Friend Shared Sub Register(ByVal nis As String, ByVal nama As String, Optional ByVal pindahan As Boolean = False, Optional ByVal prestasi As Boolean = True)
+    Friend Shared Sub Register(ByVal nis As String, ByVal nama As String, Optional ByVal pindahan As Boolean = False, Optional ByVal prestasi As Boolean = True, Optional ByVal ubah As Action(Of Pendaftaran) = Nothing)
         Dim f = Open()
         Ui.Run(Sub()
                    FillNew(f, nis, nama, pindahan, prestasi)
+                   If ubah IsNot Nothing Then ubah(f)
                    f.CmdSimpan.PerformClick()
                End Sub)
     End Sub
