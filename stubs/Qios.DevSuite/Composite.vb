@@ -175,8 +175,7 @@ Namespace Qios.DevSuite.Components
                 hosted = value
                 View.Controls.Clear()
                 View.Controls.Add(value)
-                value.Location = Point.Empty
-                value.Size = View.Size
+                value.Dock = DockStyle.Fill
             End Set
         End Property
 
@@ -186,7 +185,6 @@ Namespace Qios.DevSuite.Components
             End Get
             Set(ByVal value As Size)
                 View.Size = value
-                If hosted IsNot Nothing Then hosted.Size = value
             End Set
         End Property
     End Class
