@@ -12,6 +12,8 @@ Imports MySql.Data.MySqlClient
 Public Module Ui
     Public ReadOnly Shown As New List(Of String)
     Public ReadOnly Answers As New Queue(Of DialogResult)
+    ''' <summary>Steps a user takes in a modal window: each runs on every tick until it returns True.</summary>
+    Public ReadOnly Steps As New List(Of Func(Of Boolean))
     Private Marshal As Control
     Private ReadOnly Ready As New ManualResetEvent(False)
 
@@ -103,6 +105,7 @@ Public Module Ui
     End Sub
 
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        Steps.RemoveAll(Function(s) s())
         For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Dialog.GetType().Name <> "MessageBoxForm" Then Continue For
             Dim TextField = Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
