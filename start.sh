@@ -6,5 +6,7 @@ cd "$(dirname "$0")"
 database/setup.sh pendaftaran
 out=006_PKLStandar/src/bin/Debug/net48
 [ -f "$out/PKLStandar.exe" ] || dotnet build 006_PKLStandar/src/PKLStandar.vbproj
+# The Windows programs the Backup and connection screens start: stand-ins in stubs/ (see README).
+export PATH="$PWD/stubs/windows:$PWD/stubs/xampp:$PATH"
 cd "$out"
 MONO_IOMAP=all exec mono PKLStandar.exe

@@ -1,0 +1,51 @@
+Imports PKL_Standar
+
+Public Class BackupTests
+
+    Private Shared ReadOnly Stubs As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs"))
+
+    Public Sub New()
+        ' As start.sh does: the Windows programs the Backup screen starts are found on the PATH.
+        Dim Path As String = Environment.GetEnvironmentVariable("PATH")
+        If Not Path.StartsWith(Stubs) Then Environment.SetEnvironmentVariable("PATH", Stubs & "/windows:" & Stubs & "/xampp:" & Path)
+        Db.Reset()
+        Db.Execute("INSERT INTO jurusan VALUES ('JRS-0001', 'IPA')")
+        LoginTests.Login("ADMIN", "ADMIN")
+        PendaftaranTests.Register("1001", "Ani")
+        PendaftaranTests.Register("1002", "Budi")
+        Ui.Shown.Clear()
+    End Sub
+
+    <Fact>
+    Public Sub BackupThenRestoreBringsADeletedStudentBack()
+        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "backup-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Folder)
+        Dim b = Ui.Run(Function()
+                           Ui.Forms.Menu_Utama.CmdBackup.Activate()
+                           Return Ui.Forms.Backup
+                       End Function)
+        Ui.Run(Sub()
+                   b.TxtFolderDatabase.Text = Stubs & "\xampp\mysql"
+                   b.TxtFolderBackup.Text = Folder
+                   b.CmdBackup.Enabled = True
+                   b.CmdBackup.PerformClick()
+               End Sub)
+        Dim Deadline = Now.AddSeconds(30)
+        Dim Dump As String = Nothing
+        Do While Now < Deadline
+            Dump = IO.Directory.GetFiles(Folder, "pendaftaran_" & Format(Now, "ddMMyyyy") & "_*.sql").FirstOrDefault()
+            If Dump IsNot Nothing AndAlso IO.File.ReadAllText(Dump).Contains("-- Dump completed") Then Exit Do
+            Threading.Thread.Sleep(200)
+        Loop
+        Assert.Contains("'Budi'", IO.File.ReadAllText(Dump))
+        Db.Execute("DELETE FROM siswa WHERE nis = '1002'")
+        Ui.Answers.Enqueue(DialogResult.Yes)
+        Ui.Run(Sub()
+                   b.txtRestore.Text = Dump
+                   b.CmdRestore.Enabled = True
+                   b.CmdRestore.PerformClick()
+               End Sub)
+        Assert.Equal("Ani,Budi", Db.Scalar("SELECT GROUP_CONCAT(nama ORDER BY nis) FROM siswa"))
+        Assert.Equal(1, Ui.Shown.Count)
+    End Sub
+End Class
