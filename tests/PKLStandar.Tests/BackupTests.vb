@@ -48,4 +48,41 @@ Public Class BackupTests
         Assert.Equal("Ani,Budi", Db.Scalar("SELECT GROUP_CONCAT(nama ORDER BY nis) FROM siswa"))
         Assert.Equal(1, Ui.Shown.Count)
     End Sub
+
+    Private Shared Sub Run(ByVal program As String, ByVal arguments As String)
+        Using Started = Process.Start(New ProcessStartInfo(program, arguments) With {.UseShellExecute = False})
+            Started.WaitForExit()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub XamppAnswerStartsTheDatabaseAndARetryLogsIn()
+        Dim b = Ui.Run(Function()
+                           Ui.Forms.Menu_Utama.CmdBackup.Activate()
+                           Return Ui.Forms.Backup
+                       End Function)
+        For Each Answer In {DialogResult.OK, DialogResult.Yes, DialogResult.OK, DialogResult.Yes, DialogResult.OK}
+            Ui.Answers.Enqueue(Answer)
+        Next
+        Ui.Run(Sub()
+                   b.TabBackup.ActiveTabPage = b.TabRestoreDatabase
+                   b.txtSetingFolderXampp.Text = Stubs & "\xampp"
+                   b.CmdSimpanSeting.PerformClick()
+                   Ui.Forms.Menu_Utama.CmdLogOut.Activate()
+               End Sub)
+        Try
+            Run("service", "mariadb stop")
+            LoginTests.Login("ADMIN", "ADMIN")
+            Dim Deadline = Now.AddSeconds(60)
+            Do Until Now > Deadline OrElse Process.Start(New ProcessStartInfo("mysqladmin", "ping") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}).StandardOutput.ReadToEnd().Contains("alive")
+                Threading.Thread.Sleep(500)
+            Loop
+            Assert.True(Ui.Run(Function() Ui.Forms.Menu_Utama.PanelLogin.Visible))
+            LoginTests.Login("ADMIN", "ADMIN")
+            Assert.False(Ui.Run(Function() Ui.Forms.Menu_Utama.PanelLogin.Visible))
+        Finally
+            Run("bash", IO.Path.Combine(Stubs, "..", "database", "setup.sh"))
+        End Try
+        Assert.Contains("Peringatan !: Database error buka Xampp Control Panel sekarang ?", Ui.Shown)
+    End Sub
 End Class
