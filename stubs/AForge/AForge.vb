@@ -64,7 +64,7 @@ Namespace AForge.Video.DirectShow
         Private worker As Thread
         Private stopEvent As ManualResetEvent
 
-        Public Property Source As String
+        Private ReadOnly Source As String
         Public Property DesiredFrameRate As Integer = 10
 
         Public Event NewFrame As AForge.Video.NewFrameEventHandler Implements AForge.Video.IVideoSource.NewFrame

@@ -14,15 +14,6 @@ Namespace Qios.DevSuite.Components.Ribbon
     Public Class QRibbon
         Inherits QTabControl
 
-        Public Shadows Property ActiveTabPage As QRibbonPage
-            Get
-                Return TryCast(SelectedTab, QRibbonPage)
-            End Get
-            Set(ByVal value As QRibbonPage)
-                MyBase.ActiveTabPage = value
-            End Set
-        End Property
-
         Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
             Dim active As TabPage = SelectedTab
             Dim pages = TabPages.OfType(Of QRibbonPage)().OrderBy(Function(p) p.ButtonOrder).ToArray()
