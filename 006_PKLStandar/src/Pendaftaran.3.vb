@@ -219,8 +219,11 @@ Partial Public Class Pendaftaran
                 txt_kerja_ibu.Text = MySqlDr("pekerjaan_ibu")
                 Combo_agama_ibu.Text = MySqlDr("agama_ibu")
                 Combo_pendidikan_ibu.Text = MySqlDr("pendidikan_ibu")
-                txt_anak_ke.Text = MySqlDr("anak_ke")
+                ' The birth order starts from 1, so that neither field's rule compares a stored value
+                ' with the student shown before.
+                txt_anak_ke.Text = 1
                 txt_saudara.Text = MySqlDr("jml_saudara")
+                txt_anak_ke.Text = MySqlDr("anak_ke")
                 Combo_anak.Text = MySqlDr("setatus_anak")
                 ' Only "Wali Kandung" counts as the birth parents. Any other value enables the
                 ' guardian tab.

@@ -154,6 +154,23 @@ Public Class PendaftaranTests
     End Sub
 
     <Fact>
+    Public Sub LoadingAStudentKeepsItsBirthOrderWhateverWasShownBefore()
+        Register("1001", "Budi", ubah:=Sub(f)
+                                           f.txt_saudara.Text = "3"
+                                           f.txt_anak_ke.Text = "2"
+                                       End Sub)
+        Register("1002", "Citra", ubah:=Sub(f) f.txt_saudara.Text = "1")
+        Dim Shown = Function(kode As String) Ui.Run(Function()
+                                                         Ui.ClickRow(Ui.Forms.Pendaftaran.tabel_siswa, kode)
+                                                         Return Ui.Forms.Pendaftaran.txt_anak_ke.Text & " dari " & Ui.Forms.Pendaftaran.txt_saudara.Text
+                                                     End Function)
+        Ui.Shown.Clear()
+        Assert.Equal("2 dari 3", Shown("KD-PSB-0001"))
+        Assert.Equal("1 dari 1", Shown("KD-PSB-0002"))
+        Assert.Empty(Ui.Shown)
+    End Sub
+
+    <Fact>
     Public Sub SearchFiltersByNameNumberAndSchool()
         Register("1001", "Ani")
         Register("2002", "Budi")
