@@ -40,11 +40,11 @@ CREATE TABLE wali (
   kode_daftar varchar(20) NOT NULL PRIMARY KEY,
   nama_ayah varchar(100), alamat_ayah varchar(255), agama_ayah varchar(30), pekerjaan_ayah varchar(100), pendidikan_ayah varchar(30),
   nama_ibu varchar(100), alamat_ibu varchar(255), agama_ibu varchar(30), pekerjaan_ibu varchar(100), pendidikan_ibu varchar(30),
-  penghasilan_ortu varchar(30),
+  penghasilan_ortu int,
   anak_ke int, jml_saudara int,
   setatus_anak varchar(30), setatus_wali varchar(30),
   nama_wali varchar(100), alamat_wali varchar(255), pekerjaan_wali varchar(100), agama_wali varchar(30), pendidikan_wali varchar(30),
-  hubungan_wali varchar(50), penghasilan_wali varchar(30)
+  hubungan_wali varchar(50), penghasilan_wali int
 );
 
 CREATE TABLE syarat (

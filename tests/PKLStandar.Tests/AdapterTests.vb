@@ -40,6 +40,8 @@ Public Class AdapterTests
         Assert.Equal("Telah di bayar", Siswa.Rows(0)("BiayaDaftar"))
         Dim Wali = New DataSetReportWaliTableAdapters.LaporanWaliTableAdapter().GetData()
         Assert.Equal({"Ayah Ani", "Ayah Budi"}, Wali.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("nama_ayah"))))
+        ' Both were registered with the parents as guardians, the guardian's income left empty.
+        Assert.Equal({3000000, 0}, {Wali(0).penghasilan_ortu, Wali(0).penghasilan_wali})
     End Sub
 
     ''' <summary>

@@ -56,7 +56,6 @@ Public Class PendaftaranTests
         f.txt_anak_ke.Text = "1"
         f.txt_saudara.Text = "2"
         f.txtTotalPenghasilanOrtu.Text = "3000000"
-        f.txtPenghasilanWali.Text = "0"
         f.opt_wali_orangtua.Checked = True
         f.CheckCopyIjazah.Checked = True
         f.CheckRegistrasi.Checked = True
