@@ -62,6 +62,46 @@ Public Class MenuUtamaTests
         Assert.Equal({"Peringatan !: Harap Isi Server IP !", "Peringatan !: Harap User Name !", "Peringatan !: Harap Isi Nama Database !"}, Ui.Shown)
     End Sub
 
+    ''' <summary>Activates a ribbon item and returns what the desktop's opener (xdg-open) handed to $BROWSER.</summary>
+    Private Shared Function Opened(ByVal activate As Action(Of Menu_Utama)) As String
+        Dim Handed As String = IO.Path.Combine(IO.Path.GetTempPath(), "opener-handed.txt")
+        Dim Script As String = IO.Path.Combine(IO.Path.GetTempPath(), "opener.sh")
+        IO.File.Delete(Handed)
+        IO.File.WriteAllText(Script, "echo ""$1"" > " & Handed & ".part && mv " & Handed & ".part " & Handed & vbLf)
+        Environment.SetEnvironmentVariable("BROWSER", "sh " & Script)
+        LoginTests.Login("ADMIN", "ADMIN")
+        Ui.Run(Sub() activate(Ui.Forms.Menu_Utama))
+        Dim Deadline As Date = Now.AddSeconds(20)
+        Do Until IO.File.Exists(Handed) OrElse Now > Deadline
+            Threading.Thread.Sleep(100)
+        Loop
+        Assert.Empty(Ui.Shown)
+        Return IO.File.ReadAllText(Handed).Trim()
+    End Function
+
+    <Fact>
+    Public Sub HelpHandsHelpPdfToTheOpener()
+        ' Under the test host the program's folder is the host's, so Help.pdf is put beside it for this test.
+        Dim Beside As String = IO.Path.Combine(Application.StartupPath, "Help.pdf")
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Help.pdf"), Beside, True)
+        Try
+            Assert.Equal(Beside, Opened(Sub(m) m.CmdHelp.Activate()))
+        Finally
+            IO.File.Delete(Beside)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub KunjungiWebsiteHandsTheSavedAddressToTheOpener()
+        PKL_Standar.My.MySettings.Default.WebsiteURL = "http://sekolah.example/psb"
+        Assert.Equal("http://sekolah.example/psb", Opened(Sub(m) m.CmdWebsite.Activate()))
+    End Sub
+
+    <Fact>
+    Public Sub UpdateHandsItsAddressToTheOpener()
+        Assert.Equal("http://psb-update.example", Opened(Sub(m) m.LaunchUpdate.Activate()))
+    End Sub
+
     <Fact>
     Public Sub LogOutExitAndApplicationButtonAsk()
         LoginTests.Login("ADMIN", "ADMIN")
