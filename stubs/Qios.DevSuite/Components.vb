@@ -290,6 +290,15 @@ Namespace Qios.DevSuite.Components
             UseVisualStyleBackColor = False
             BackColor = QTheme.Palette.Button
         End Sub
+
+        ' Mono lays a button's caption out 4 px inside each edge and leaves it out where it does not fit;
+        ' the Qios button shows it at any size, so a low button draws its own caption.
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If TextRenderer.MeasureText(Text, Font).Height > ClientSize.Height - 8 Then
+                TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
+            End If
+        End Sub
     End Class
 
     Public Class QTextBox
