@@ -33,6 +33,8 @@ Public Class Chart
             MySQL.MySqlCmd.Parameters.Clear()
             MySQL.MySqlCmd.Parameters.AddWithValue("@jurusan", NamaJurusan)
             MySQL.MySqlCmd.Connection = MySQL.MySqlConn
+            ' A failed count shows 0, not the count of the major before.
+            jmlTotal = 0
             Try
                 ' Only one reader may be open on a connection, so this one is closed before the
                 ' next major is queried.
@@ -252,8 +254,14 @@ Public Class Chart
     ''' tested in Chart_Load.
     ''' </summary>
     Private Sub CmdSetChart_Click(sender As System.Object, e As System.EventArgs) Handles CmdSetChart.Click
-        ' My.Settings is changed before the prompt, so answering No still leaves the new values in
-        ' memory for this session and the timer below uses them; only Save persists them.
+        ' The timer needs a whole number of at least 1: an empty box, two dots or 0 is refused.
+        If Not IsNumeric(txtInterval.Text) OrElse CInt(txtInterval.Text) < 1 Then
+            MessageBox.Show("Interval reload harus angka lebih dari 0 !", "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+        ' The prompt comes first, so answering No changes neither the settings nor the timer.
+        Dim answer As DialogResult = MessageBox.Show("Yakin anda ingin mengubah pangaturan grafik ?", "Konfirmasi  !", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        If answer <> DialogResult.Yes Then Exit Sub
         If OptTipeDonat.Checked = True Then
             My.Settings.TipeChartJurusan = "Doughnut"
             My.Settings.LegendChartJurusan = True
@@ -280,9 +288,8 @@ Public Class Chart
 
         End If
 
-        ' An empty box throws here; a decimal is rounded half to even, so 1.5 and 2.5 both give 2.
+        ' A decimal is rounded half to even, so 1.5 and 2.5 both give 2.
         My.Settings.IntervalReload = CInt(txtInterval.Text)
-        Dim answer As DialogResult = MessageBox.Show("Yakin anda ingin mengubah pangaturan grafik ?", "Konfirmasi  !", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
         If answer = DialogResult.Yes Then
             My.Settings.Save()
