@@ -45,10 +45,15 @@ Public Class Backup
 
     Private Sub CmdRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdRestore.Click
         If MessageBox.Show("Proses Restore database akan menghapus database " & My.Settings.NamaDatabase & " dan mengganti nya dengan : " & Me.txtRestore.Text & " Restore sekarang ?", "Peringatan !", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
+            ' Nothing is dropped unless the restore file and the bin folder's mysql are there.
+            If Not File.Exists(Me.txtRestore.Text) OrElse Not File.Exists(Me.TxtFolderDatabase.Text & "\bin\mysql.exe") Then
+                MessageBox.Show("File restore atau mysql.exe di folder bin tidak ditemukan ! Database tidak diubah.", "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End If
             Try
 
                 ' The tables are dropped first so the dump can recreate them; if the later mysql
-                ' step fails, they stay dropped.
+                ' step fails, they stay dropped and the failure is reported below.
                 MySQL.MySqlCmd.CommandText = "drop tables IF EXISTS jurusan, nilai, other, siswa, syarat, user, wali"
                 MySQL.MySqlCmd.Connection = MySQL.MySqlConn
                 MySQL.MySqlCmd.ExecuteNonQuery()
@@ -72,6 +77,8 @@ Public Class Backup
                 ' would block.
                 reverseweb.Close()
                 cmdProc.WaitForExit()
+                ' cmd ends with the exit code of mysql, its last command: not 0 is a failed import.
+                If cmdProc.ExitCode <> 0 Then MessageBox.Show("Restore database gagal ! Periksa file restore : " & Me.txtRestore.Text, "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 cmdProc.Close()
             Catch ex As Exception
                 MessageBox.Show(ex.Message)

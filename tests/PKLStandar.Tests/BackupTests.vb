@@ -39,14 +39,35 @@ Public Class BackupTests
         Loop
         Assert.Contains("'Budi'", IO.File.ReadAllText(Dump))
         Db.Execute("DELETE FROM siswa WHERE nis = '1002'")
+        Restore(b, Dump)
+        Assert.Equal("Ani,Budi", Db.Scalar("SELECT GROUP_CONCAT(nama ORDER BY nis) FROM siswa"))
+        Assert.Equal(1, Ui.Shown.Count)
+    End Sub
+
+    <Fact>
+    Public Sub RestoreWithoutAFileDropsNothingAndAFailedImportIsReported()
+        Dim Bad As String = IO.Path.Combine(IO.Path.GetTempPath(), "bukan-dump.sql")
+        IO.File.WriteAllText(Bad, "ini bukan perintah SQL")
+        Dim b = Ui.Run(Function()
+                           Ui.Forms.Menu_Utama.CmdBackup.Activate()
+                           Return Ui.Forms.Backup
+                       End Function)
+        Restore(b, "")
+        Assert.Equal(2L, Db.Scalar("SELECT COUNT(*) FROM siswa"))
+        Restore(b, Bad)
+        Assert.Equal({"Peringatan !: File restore atau mysql.exe di folder bin tidak ditemukan ! Database tidak diubah.",
+                      "Peringatan !: Restore database gagal ! Periksa file restore : " & Bad}, Ui.Shown.Where(Function(m) Not m.Contains("Restore sekarang")))
+    End Sub
+
+    ''' <summary>Restore from a file with the stand-in XAMPP folder, answered Yes.</summary>
+    Private Shared Sub Restore(ByVal b As Backup, ByVal file As String)
         Ui.Answers.Enqueue(DialogResult.Yes)
         Ui.Run(Sub()
-                   b.txtRestore.Text = Dump
+                   b.TxtFolderDatabase.Text = Stubs & "\xampp\mysql"
+                   b.txtRestore.Text = file
                    b.CmdRestore.Enabled = True
                    b.CmdRestore.PerformClick()
                End Sub)
-        Assert.Equal("Ani,Budi", Db.Scalar("SELECT GROUP_CONCAT(nama ORDER BY nis) FROM siswa"))
-        Assert.Equal(1, Ui.Shown.Count)
     End Sub
 
     Private Shared Sub Run(ByVal program As String, ByVal arguments As String)
