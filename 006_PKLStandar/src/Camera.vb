@@ -49,7 +49,7 @@ Public Class Camera
             Me.Close()
         Else
             MessageBox.Show("Harap Aktifkan Kamera ! ", "Peringatan !", _
-                                MessageBoxButtons.YesNo, _
+                                MessageBoxButtons.OK, _
                                 MessageBoxIcon.Exclamation)
         End If
     End Sub
@@ -64,6 +64,9 @@ Public Class Camera
             ' filled in Load.
             Dim Cam As VideoCaptureDevice = New VideoCaptureDevice(Kamera.Item(ComboKamera.SelectedIndex).MonikerString)
             Cam.DesiredFrameRate = 10
+            ' The camera shown before is stopped before the player takes the new one.
+            KameraPreview.SignalToStop()
+            KameraPreview.WaitForStop()
             KameraPreview.VideoSource = Cam
             KameraPreview.Start()
         End If

@@ -28,8 +28,8 @@ Public Class Seting
     End Sub
     ''' <summary>
     ''' Builds the next programme ID from the highest one stored. For example, "JRS-0007" splits on
-    ''' "-" to "0007", which becomes 8; its length is 1, so two zeros are added to the starting "0",
-    ''' giving "JRS-0008". The padding keeps four digits only while the number stays below 1000.
+    ''' "-" to "0007", which becomes 8; its length is 1, so three zeros are added, giving
+    ''' "JRS-0008". The padding keeps four digits, so 1000 still sorts above 0999.
     ''' </summary>
     Private Sub KodeOto()
         Try
@@ -49,8 +49,8 @@ Public Class Seting
                 Akhir = List(UBound(List))
                 Isi = Akhir + 1
                 Panjang = Isi.ToString.Length
-                TNomor = 3 - Panjang
-                Dim Nol As String = "0"
+                TNomor = 4 - Panjang
+                Dim Nol As String = ""
                 Dim I As Integer = 1
                 For I = 1 To TNomor
                     Nol = Nol & "0"
@@ -214,8 +214,8 @@ Public Class Seting
     End Sub
 
     Private Sub CmdTestKoneksi_Click(sender As Object, e As EventArgs) Handles CmdTestKoneksi.Click
-        ' The shared connection is reused with the typed values. If opening fails, it keeps the
-        ' new string and stays closed.
+        ' The shared connection is reused with the typed values. If opening fails, the program goes
+        ' back to its saved connection through DefaultKoneksi.
         MySqlConn.Close()
         MySqlConn.ConnectionString = "server=" & txtServerIp.Text & ";user id=" & txtDatabaseUser.Text & ";password=" & txtDatabasePass.Text & ";database=" & txtNamaDatabase.Text & " ;Convert Zero Datetime=True"
         Try
@@ -229,6 +229,7 @@ Public Class Seting
 
         Catch ex As Exception
             MessageBox.Show("Gagal Menyambungkan Database : " & ex.Message, "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            DefaultKoneksi()
         End Try
 
 
@@ -522,7 +523,7 @@ Public Class Seting
         Try
             ' With no image loaded this throws, and logo stays Nothing.
             PictureBoxLogoSekolah.Image.Save(umstream, PictureBoxLogoSekolah.Image.RawFormat)
-            logo = umstream.GetBuffer
+            logo = umstream.ToArray
         Catch ex As Exception
             logo = Nothing
         End Try
@@ -556,8 +557,11 @@ Public Class Seting
         Dim fd As New OpenFileDialog
         fd.Filter = "Png Image files (*.png)|*.png|All files (*.*)|*.*"
         If fd.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' Image.FromFile keeps the file open for as long as the image is in use.
-            PictureBoxLogoSekolah.Image = Image.FromFile(fd.FileName)
+            ' The file is read into memory, so it is not held open, and the logo shown before is
+            ' released.
+            Dim LogoLama As Image = PictureBoxLogoSekolah.Image
+            PictureBoxLogoSekolah.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(fd.FileName)))
+            If LogoLama IsNot Nothing Then LogoLama.Dispose()
         End If
     End Sub
 

@@ -48,8 +48,8 @@ Public Class User
                     Dim Tambah As Integer
                     Tambah = CDbl(Kanan) + 1
                     Dim Bnyk As Integer = Tambah.ToString.Length
-                    Dim Hsl As Integer = 3 - Bnyk
-                    Dim Nol As String = "0"
+                    Dim Hsl As Integer = 4 - Bnyk
+                    Dim Nol As String = ""
                     For a As Integer = 1 To Hsl
                         Nol = Nol + "0"
                     Next
@@ -92,7 +92,11 @@ Public Class User
         Dim objfile As New OpenFileDialog
         objfile.Filter = "Image files (*.jpg)|*.jpg|All files (*.*)|*.*"
         If objfile.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            BoxFoto.Image = Image.FromFile(objfile.FileName)
+            ' The file is read into memory, so it is not held open, and the photo shown before is
+            ' released.
+            Dim FotoLama As Image = BoxFoto.Image
+            BoxFoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(objfile.FileName)))
+            If FotoLama IsNot Nothing Then FotoLama.Dispose()
         End If
     End Sub
 
@@ -133,9 +137,10 @@ Public Class User
             Catch
                 BoxFoto.Image = Nothing
             End Try
-            MySqlDr.Close()
-            MySqlCmd.Dispose()
         End If
+        ' Closed also when the user is no longer there.
+        MySqlDr.Close()
+        MySqlCmd.Dispose()
     End Sub
 
     Private Sub CmdSimpan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSimpan.Click
@@ -143,7 +148,7 @@ Public Class User
         Dim ms As New IO.MemoryStream
         Try
             BoxFoto.Image.Save(ms, BoxFoto.image.RawFormat)
-            Gambar = ms.GetBuffer
+            Gambar = ms.ToArray
         Catch ex As Exception
             Gambar = Nothing
         End Try
@@ -245,7 +250,7 @@ Public Class User
         Dim ms As New IO.MemoryStream
         Try
             BoxFoto.Image.Save(ms, BoxFoto.image.RawFormat)
-            Gambar = ms.GetBuffer
+            Gambar = ms.ToArray
         Catch ex As Exception
             Gambar = Nothing
         End Try
@@ -263,6 +268,8 @@ Public Class User
             With MySqlCmd
                 .CommandText = "update user set nama_user = @nama_user, password = @password, user_akses = @user_akses, gambar = @gambar where id_user = @id_user;"
                 .Connection = MySqlConn
+                ' Parameters left by a failed insert would otherwise be added twice.
+                .Parameters.Clear()
 
                 'Tentukan Nilai Parameter
                 .Parameters.AddWithValue("@id_user", txt_id_user.Text)

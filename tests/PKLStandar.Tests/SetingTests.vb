@@ -105,6 +105,19 @@ Public Class SetingTests
     End Sub
 
     <Fact>
+    Public Sub AFailedTestKoneksiGoesBackToTheSavedConnection()
+        Dim f = Open()
+        Ui.Run(Sub()
+                   f.TabSeting.ActiveTabPage = f.TabPageSeting
+                   f.txtDatabasePass.Text = "salah"
+                   f.CmdTestKoneksi.PerformClick()
+                   Assert.Equal(ConnectionState.Open, MySQL.MySqlConn.State)
+                   Assert.Equal("pendaftaran", MySQL.MySqlConn.Database)
+               End Sub)
+        Assert.StartsWith("Peringatan !: Gagal Menyambungkan Database : ", Assert.Single(Ui.Shown))
+    End Sub
+
+    <Fact>
     Public Sub SchoolInfoIsSavedAndLoadedBack()
         Dim f = Open()
         Ui.Run(Sub()
