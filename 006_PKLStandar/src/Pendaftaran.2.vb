@@ -171,25 +171,29 @@ Partial Public Class Pendaftaran
         ' removed before this one is added.
         MySqlCmd.Parameters.Clear()
         MySqlCmd.Parameters.AddWithValue("@tahun", My.Settings.Tahun)
-        MySqlDr = MySqlCmd.ExecuteReader
-        tabel_siswa.Items.Clear()
-        While MySqlDr.Read
-            With tabel_siswa.Items.Add(MySqlDr.Item("kode_daftar"))
-                ' Subitems are added in the ListView's column order, not the SELECT order. Alamat
-                ' comes before jenis_kelamin here.
-                .subitems.add(MySqlDr.Item("nis"))
-                .subitems.add(MySqlDr.Item("nama"))
-                .subitems.add(MySqlDr.Item("alamat"))
-                .subitems.add(MySqlDr.Item("jenis_kelamin"))
-                .subitems.add(MySqlDr.Item("jurusan"))
-                .subitems.add(MySqlDr.Item("tgl_lahir"))
-                .subitems.add(MySqlDr.Item("asal_SMP"))
-            End With
-        End While
+        Try
+            MySqlDr = MySqlCmd.ExecuteReader
+            tabel_siswa.Items.Clear()
+            While MySqlDr.Read
+                With tabel_siswa.Items.Add(MySqlDr.Item("kode_daftar"))
+                    ' Subitems are added in the ListView's column order, not the SELECT order. Alamat
+                    ' comes before jenis_kelamin here.
+                    .subitems.add(MySqlDr.Item("nis"))
+                    .subitems.add(MySqlDr.Item("nama"))
+                    .subitems.add(MySqlDr.Item("alamat"))
+                    .subitems.add(MySqlDr.Item("jenis_kelamin"))
+                    .subitems.add(MySqlDr.Item("jurusan"))
+                    .subitems.add(MySqlDr.Item("tgl_lahir"))
+                    .subitems.add(MySqlDr.Item("asal_SMP"))
+                End With
+            End While
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
         MySqlCmd.Parameters.Clear()
         MySqlCmd.Dispose()
         ' The reader must be closed before another command runs on MySqlConn, because the
-        ' connection allows only one open reader.
+        ' connection allows only one open reader; a failed read closes it here too.
         MySqlDr.Close()
     End Sub
     ''' <summary>
@@ -232,10 +236,10 @@ Partial Public Class Pendaftaran
                     akhir = split(UBound(split))
                     Tampung = akhir + 1
                     pjg = Tampung.ToString.Length
-                    ' kek starts with one "0" and gets 3 - length more. This pads to four digits
-                    ' only while the number is below 1000.
-                    pjg_kode = 3 - pjg
-                    kek = "0"
+                    ' kek gets 4 - length zeros, so the number is padded to four digits and 1000
+                    ' still sorts above 0999.
+                    pjg_kode = 4 - pjg
+                    kek = ""
                     For i = 1 To pjg_kode Step 1
                         kek = kek & "0"
                     Next
@@ -282,8 +286,8 @@ Partial Public Class Pendaftaran
                     akhir = split(UBound(split))
                     Tampung = akhir + 1
                     pjg = Tampung.ToString.Length
-                    pjg_kode = 3 - pjg
-                    kek = "0"
+                    pjg_kode = 4 - pjg
+                    kek = ""
                     For i = 1 To pjg_kode Step 1
                         kek = kek & "0"
                     Next
@@ -313,8 +317,8 @@ Partial Public Class Pendaftaran
         Akhir = splitcount(UBound(splitcount))
         Tampung = Akhir + 1
         pjg = Tampung.ToString.Length
-        pjg_kode = 3 - pjg
-        kek = "0"
+        pjg_kode = 4 - pjg
+        kek = ""
         For i = 1 To pjg_kode Step 1
             kek = kek & "0"
         Next

@@ -10,7 +10,8 @@ Partial Public Class Pendaftaran
             OFD.Filter = "Image files (*.jpg)|*.jpg|All files (*.*)|*.*"
 
             If OFD.ShowDialog() = DialogResult.OK Then
-                BoxFoto.Image = Bitmap.FromFile(OFD.FileName)
+                ' Read into memory, so the file is not held open while the photo is shown.
+                BoxFoto.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(OFD.FileName)))
             End If
         Catch ex As Exception
             MessageBox.Show("File yang anda pilih tidak sesuai ! Error : " & ex.Message & "", "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -78,6 +79,7 @@ Partial Public Class Pendaftaran
             MySqlDr.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            MySqlDr.Close()
         End Try
     End Sub
     Private Sub tabel_siswa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabel_siswa.Click
@@ -166,11 +168,13 @@ Partial Public Class Pendaftaran
                     BoxFoto.Image = Nothing
                     FotoInfoSiswa.Image = Nothing
                 End Try
-                MySqlDr.Close()
-                MySqlCmd.Dispose()
             End If
+            ' Closed also when no row is found, before the queries below use the connection.
+            MySqlDr.Close()
+            MySqlCmd.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            MySqlDr.Close()
         End Try
 
         With MySqlCmd
@@ -194,6 +198,7 @@ Partial Public Class Pendaftaran
             MySqlDr.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            MySqlDr.Close()
         End Try
 
         With MySqlCmd
@@ -206,7 +211,8 @@ Partial Public Class Pendaftaran
             MySqlDr = MySqlCmd.ExecuteReader()
             If MySqlDr.Read = True Then
                 ' These fields are assigned without ToString. A NULL column throws here, the
-                ' remaining guardian fields are skipped, and the catch shows the message.
+                ' remaining guardian fields are skipped, and the catch shows the message and
+                ' closes the reader.
                 txt_ayah.Text = MySqlDr("nama_ayah")
                 txt_alm_ayah.Text = MySqlDr("alamat_ayah")
                 txt_kerja_ayah.Text = MySqlDr("pekerjaan_ayah")
@@ -245,6 +251,7 @@ Partial Public Class Pendaftaran
             MySqlDr.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            MySqlDr.Close()
         End Try
         With MySqlCmd
             .CommandText = "Select * from Syarat Where kode_daftar = @kode"
@@ -286,6 +293,7 @@ Partial Public Class Pendaftaran
             MySqlDr.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            MySqlDr.Close()
         End Try
         IsiPrestasi()
     End Sub
@@ -305,20 +313,24 @@ Partial Public Class Pendaftaran
         ' lists every applicant of the year in My.Settings.Tahun.
         MySqlCmd.Parameters.AddWithValue("@cari", "%" & txt_cari.Text & "%")
         MySqlCmd.Parameters.AddWithValue("@tahun", My.Settings.Tahun)
-        MySqlDr = MySqlCmd.ExecuteReader()
-        tabel_siswa.Items.Clear()
-        While MySqlDr.Read
-            ' This column order fixes the SubItems indexes read in tabel_siswa_Click.
-            With tabel_siswa.Items.Add(MySqlDr("kode_daftar"))
-                .subitems.add(MySqlDr("nis"))
-                .subitems.add(MySqlDr("nama"))
-                .subitems.add(MySqlDr("alamat"))
-                .subitems.add(MySqlDr("jenis_kelamin"))
-                .subitems.add(MySqlDr("jurusan"))
-                .subitems.add(MySqlDr("tgl_lahir"))
-                .subitems.add(MySqlDr("asal_SMP"))
-            End With
-        End While
+        Try
+            MySqlDr = MySqlCmd.ExecuteReader()
+            tabel_siswa.Items.Clear()
+            While MySqlDr.Read
+                ' This column order fixes the SubItems indexes read in tabel_siswa_Click.
+                With tabel_siswa.Items.Add(MySqlDr("kode_daftar"))
+                    .subitems.add(MySqlDr("nis"))
+                    .subitems.add(MySqlDr("nama"))
+                    .subitems.add(MySqlDr("alamat"))
+                    .subitems.add(MySqlDr("jenis_kelamin"))
+                    .subitems.add(MySqlDr("jurusan"))
+                    .subitems.add(MySqlDr("tgl_lahir"))
+                    .subitems.add(MySqlDr("asal_SMP"))
+                End With
+            End While
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
         MySqlCmd.Dispose()
         MySqlDr.Close()
     End Sub

@@ -65,11 +65,11 @@ Partial Public Class Pendaftaran
 
                                             End If
                                             ' This check must stay ahead of the CDbl call further
-                                            ' down, because it keeps empty text out of that
-                                            ' conversion. The subject scores that follow are
+                                            ' down, because it keeps empty and non-numeric text
+                                            ' out of that conversion. The subject scores that follow are
                                             ' compared only with the literal text "0", so any
                                             ' other text passes on to the insert unchanged.
-                                            If txt_rata2.Text <> "" And txt_rata2.Text <> "0" Then
+                                            If txt_rata2.Text <> "" And txt_rata2.Text <> "0" And IsNumeric(txt_rata2.Text) Then
                                                 If txt_mtk.Text <> "0" Then
                                                     If txt_bi.Text <> "0" Then
                                                         If txt_en.Text <> "0" Then
@@ -104,13 +104,13 @@ Partial Public Class Pendaftaran
                                                                                         ' and buffer is Nothing. The student is still
                                                                                         ' inserted with that value for @gambar.
                                                                                         BoxFoto.Image.Save(ms, BoxFoto.Image.RawFormat)
-                                                                                        buffer = ms.GetBuffer
+                                                                                        buffer = ms.ToArray
                                                                                     Catch ex As Exception
                                                                                         buffer = Nothing
                                                                                     End Try
-                                                                                    ' buffer still refers to the stream's byte array
-                                                                                    ' after Close. The array must be taken before this
-                                                                                    ' line, but it stays usable afterwards.
+                                                                                    ' buffer is a copy of the bytes written, without the
+                                                                                    ' stream's unused capacity, and stays usable after
+                                                                                    ' Close.
                                                                                     ms.Close()
                                                                                     Dim Daftar, Jenis, Wali, Penerimaan, IjazahData, KKdata, SKHUNdata, daftardata, Foto As String
                                                                                     ' The checks above guarantee that one of the two
@@ -194,10 +194,11 @@ Partial Public Class Pendaftaran
                                                                                         test = "Test"
                                                                                     End If
                                                                                     ' No transaction wraps the inserts into siswa,
-                                                                                    ' nilai, wali and syarat. Each insert has its own
-                                                                                    ' Try, so a failure shows a message and the next
-                                                                                    ' insert still runs. Rows already written stay in
-                                                                                    ' the database.
+                                                                                    ' nilai, wali and syarat. A failed siswa or syarat
+                                                                                    ' insert shows its message and ends the save; a
+                                                                                    ' failed nilai or wali insert shows its message and
+                                                                                    ' the next insert still runs. Rows already written
+                                                                                    ' stay in the database.
                                                                                     Try
                                                                                         ' Columns and values are matched by position, not by
                                                                                         ' name, so @SetatusPenerimaan fills the penerimaan
@@ -257,6 +258,8 @@ Partial Public Class Pendaftaran
                                                                                         ' parameters from being carried into the nilai
                                                                                         ' insert.
                                                                                         MySQL.MySqlCmd.Parameters.Clear()
+                                                                                        ' Without the student row nothing else is written.
+                                                                                        Exit Sub
                                                                                     End Try
                                                                                     Try
                                                                                         MySQL.StrSQL = "insert into nilai (kode_daftar ,mtk, ipa, ips, b_eng, b_ind, avg_un, avg_seleksi, nilai_total) "
@@ -334,23 +337,29 @@ Partial Public Class Pendaftaran
                                                                                         MessageBox.Show("Gagal simpan ke tabel wali : " & ex.Message, "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                                                                     End Try
                                                                                     'procedur simpan syarat'
-                                                                                    MySQL.StrSQL = "insert into syarat(FotoCopyIjazah, FotoSiswa, BiayaDaftar, FotoCopySKHUN, kode_daftar, FotoCopyKK)"
-                                                                                    ' MySQL accepts VALUE as a synonym of VALUES. No
-                                                                                    ' space is needed before it because the previous
-                                                                                    ' part ends with ")".
-                                                                                    MySQL.StrSQL += "value (@FotoCopyIjazah, @FotoSiswa, @BiayaDaftar, @FotoCopySKHUN, @kode_daftar, @FotoCopyKK)"
-                                                                                    MySQL.MySqlCmd.CommandText = MySQL.StrSQL
-                                                                                    MySQL.MySqlCmd.Parameters.AddWithValue("@FotoCopyIjazah", IjazahData)
-                                                                                    MySQL.MySqlCmd.Parameters.AddWithValue("@FotoSiswa", Foto)
-                                                                                    MySQL.MySqlCmd.Parameters.AddWithValue("@BiayaDaftar", daftardata)
-                                                                                    MySQL.MySqlCmd.Parameters.AddWithValue("@FotoCopySKHUN", SKHUNdata)
-                                                                                    MySQL.MySqlCmd.Parameters.AddWithValue("@kode_daftar", txtKodePendaftaran.Text)
-                                                                                    MySQL.MySqlCmd.Parameters.AddWithValue("@FotoCopyKK", KKdata)
-                                                                                    MySQL.MySqlCmd.ExecuteNonQuery()
-                                                                                    MySQL.MySqlCmd.Parameters.Clear()
-                                                                                    MySQL.MySqlCmd.Dispose()
+                                                                                    Try
+                                                                                        MySQL.StrSQL = "insert into syarat(FotoCopyIjazah, FotoSiswa, BiayaDaftar, FotoCopySKHUN, kode_daftar, FotoCopyKK)"
+                                                                                        ' MySQL accepts VALUE as a synonym of VALUES. No
+                                                                                        ' space is needed before it because the previous
+                                                                                        ' part ends with ")".
+                                                                                        MySQL.StrSQL += "value (@FotoCopyIjazah, @FotoSiswa, @BiayaDaftar, @FotoCopySKHUN, @kode_daftar, @FotoCopyKK)"
+                                                                                        MySQL.MySqlCmd.CommandText = MySQL.StrSQL
+                                                                                        MySQL.MySqlCmd.Parameters.AddWithValue("@FotoCopyIjazah", IjazahData)
+                                                                                        MySQL.MySqlCmd.Parameters.AddWithValue("@FotoSiswa", Foto)
+                                                                                        MySQL.MySqlCmd.Parameters.AddWithValue("@BiayaDaftar", daftardata)
+                                                                                        MySQL.MySqlCmd.Parameters.AddWithValue("@FotoCopySKHUN", SKHUNdata)
+                                                                                        MySQL.MySqlCmd.Parameters.AddWithValue("@kode_daftar", txtKodePendaftaran.Text)
+                                                                                        MySQL.MySqlCmd.Parameters.AddWithValue("@FotoCopyKK", KKdata)
+                                                                                        MySQL.MySqlCmd.ExecuteNonQuery()
+                                                                                        MySQL.MySqlCmd.Parameters.Clear()
+                                                                                        MySQL.MySqlCmd.Dispose()
+                                                                                    Catch ex As Exception
+                                                                                        MySQL.MySqlCmd.Parameters.Clear()
+                                                                                        MessageBox.Show("Gagal simpan ke tabel syarat : " & ex.Message, "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                                                                        Exit Sub
+                                                                                    End Try
                                                                                     ' This message appears once the syarat insert has
-                                                                                    ' run, even if one of the earlier inserts reported a
+                                                                                    ' run, even if the nilai or wali insert reported a
                                                                                     ' failure through its own message.
                                                                                     MessageBox.Show("Data siswa " & txtNamaSiswa.Text & " tersimpan !", "Informasi !", MessageBoxButtons.OK, MessageBoxIcon.Information)
                                                                                     Call IsiTabelSiswa()
@@ -362,24 +371,29 @@ Partial Public Class Pendaftaran
                                                                                         ' zero-based row index. Each row needs at least four
                                                                                         ' columns, because SubItems(1) to SubItems(3) are
                                                                                         ' read.
-                                                                                        For x As Integer = 1 To TabelPrestasi.Items.Count
-                                                                                            With MySQL.MySqlCmd
-                                                                                                .CommandText = "Insert into prestasi (kode_prestasi, kode_daftar, Nama_prestasi, Tingkat, Tahun) Values "
-                                                                                                .CommandText += "(@kode_prestasi, @kode_daftar"
-                                                                                                .CommandText += ", @Nama_prestasi"
-                                                                                                .CommandText += ", @Tingkat"
-                                                                                                .CommandText += ", @Tahun) ;"
-                                                                                                .Parameters.AddWithValue("@kode_prestasi", TabelPrestasi.Items(intItemCount).Text)
-                                                                                                .Parameters.AddWithValue("@kode_daftar", txtKodePendaftaran.Text)
-                                                                                                .Parameters.AddWithValue("@Nama_prestasi", TabelPrestasi.Items(intItemCount).SubItems(1).Text)
-                                                                                                .Parameters.AddWithValue("@Tingkat", TabelPrestasi.Items(intItemCount).SubItems(2).Text)
-                                                                                                .Parameters.AddWithValue("@Tahun", TabelPrestasi.Items(intItemCount).SubItems(3).Text)
-                                                                                                .Connection = MySQL.MySqlConn
-                                                                                                .ExecuteNonQuery()
-                                                                                                .Parameters.Clear()
-                                                                                            End With
-                                                                                            intItemCount += 1
-                                                                                        Next
+                                                                                        Try
+                                                                                            For x As Integer = 1 To TabelPrestasi.Items.Count
+                                                                                                With MySQL.MySqlCmd
+                                                                                                    .CommandText = "Insert into prestasi (kode_prestasi, kode_daftar, Nama_prestasi, Tingkat, Tahun) Values "
+                                                                                                    .CommandText += "(@kode_prestasi, @kode_daftar"
+                                                                                                    .CommandText += ", @Nama_prestasi"
+                                                                                                    .CommandText += ", @Tingkat"
+                                                                                                    .CommandText += ", @Tahun) ;"
+                                                                                                    .Parameters.AddWithValue("@kode_prestasi", TabelPrestasi.Items(intItemCount).Text)
+                                                                                                    .Parameters.AddWithValue("@kode_daftar", txtKodePendaftaran.Text)
+                                                                                                    .Parameters.AddWithValue("@Nama_prestasi", TabelPrestasi.Items(intItemCount).SubItems(1).Text)
+                                                                                                    .Parameters.AddWithValue("@Tingkat", TabelPrestasi.Items(intItemCount).SubItems(2).Text)
+                                                                                                    .Parameters.AddWithValue("@Tahun", TabelPrestasi.Items(intItemCount).SubItems(3).Text)
+                                                                                                    .Connection = MySQL.MySqlConn
+                                                                                                    .ExecuteNonQuery()
+                                                                                                    .Parameters.Clear()
+                                                                                                End With
+                                                                                                intItemCount += 1
+                                                                                            Next
+                                                                                        Catch ex As Exception
+                                                                                            MySQL.MySqlCmd.Parameters.Clear()
+                                                                                            MessageBox.Show("Gagal simpan ke tabel prestasi : " & ex.Message, "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                                                                        End Try
                                                                                         Call IsiPrestasi()
                                                                                     End If
                                                                                     ' The next code is made only after the achievements

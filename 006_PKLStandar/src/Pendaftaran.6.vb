@@ -59,23 +59,24 @@ Partial Class Pendaftaran
                 CmdUpdate.Enabled = False
             Catch ex As Exception
                 MessageBox.Show("Gagal hapus data error : " & ex.Message, "Error !", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                IaMtTransaction.Rollback()
+                ' Nothing is rolled back when the transaction could not begin.
+                If IaMtTransaction IsNot Nothing Then IaMtTransaction.Rollback()
                 MySQLCmd.Parameters.Clear()
             End Try
         End If
     End Sub
     Private Sub CmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdUpdate.Click
         If txtNoInduk.Text <> "" Then
-            ' The grades must be filled in before an update. An empty average or the literal "0"
-            ' sends the user to the grades tab.
-            If txt_rata2.Text <> "" And txt_rata2.Text <> "0" Then
+            ' The grades must be filled in before an update. An empty or non-numeric average or the
+            ' literal "0" sends the user to the grades tab.
+            If txt_rata2.Text <> "" And txt_rata2.Text <> "0" And IsNumeric(txt_rata2.Text) Then
                 ' When saving the photo throws, for instance because BoxFoto holds no image,
                 ' MyByteArray stays Nothing and the update still runs.
                 Dim MyStream As New MemoryStream
                 Dim MyByteArray() As Byte
                 Try
                     BoxFoto.Image.Save(MyStream, BoxFoto.Image.RawFormat)
-                    MyByteArray = MyStream.GetBuffer
+                    MyByteArray = MyStream.ToArray
                 Catch ex As Exception
                     MyByteArray = Nothing
                 End Try
@@ -112,14 +113,16 @@ Partial Class Pendaftaran
                 End If
 
                 'update data siswa
+                Dim Transaksi As MySqlTransaction = Nothing
                 Try
 
-                    ' The tables are updated one after another with no transaction. Each step has
-                    ' its own Try, so a failure shows a message and the next table is still
-                    ' updated, while rows already changed stay changed. The success message at the
-                    ' end appears even when one of these steps reported an error.
+                    ' The tables are updated in one transaction. A failed step shows its message,
+                    ' the steps before it are rolled back and the update stops, so the success
+                    ' message at the end appears only when every table was updated.
+                    Transaksi = MySQLConn.BeginTransaction
+                    MySQLCmd.Transaction = Transaksi
                     StrSQL = "update siswa set nis = @nis, nama = @nama, alamat = " _
-                                    & "@alamat, tgl_lahir = @tgl_lahir, tgl_daftar = @tgl_daftar, jenis_kelamin = @jenis_kelamin "
+                                    & "@alamat, tgl_lahir = @tgl_lahir, tgl_daftar = IFNULL(tgl_daftar, @tgl_daftar), jenis_kelamin = @jenis_kelamin "
 
                     StrSQL += ", asal_SMP = @asal_SMP, asal_SMA = @asal_SMA, alamat_asal_SMA = @alamat_asal_SMA"
 
@@ -133,8 +136,8 @@ Partial Class Pendaftaran
                         .Parameters.AddWithValue("@jenis_kelamin", jns_kelamin)
                         ' Dates are sent as text in year/month/day order.
                         .Parameters.AddWithValue("@tgl_lahir", DateTglLahir.Value.Date.ToString("yyyy/MM/dd"))
-                        ' The registration date is reset to today on every update, not kept from
-                        ' the original registration.
+                        ' The registration date is kept; today's date fills it only where none was
+                        ' stored.
                         .Parameters.AddWithValue("@tgl_daftar", Date.Now.ToString("yyyy/MM/dd"))
                         .Parameters.AddWithValue("@gambar", MyByteArray)
                         .Parameters.AddWithValue("@jenis_daftar", setatus_anak)
@@ -160,6 +163,8 @@ Partial Class Pendaftaran
                     MySQLCmd.Dispose()
                     MySQLCmd.Parameters.Clear()
                     MessageBox.Show("Gagal update ke tabel siswa : " & ex.Message, "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    If Transaksi IsNot Nothing Then Transaksi.Rollback()
+                    Exit Sub
                 End Try
 
                 'update data nilai
@@ -189,6 +194,8 @@ Partial Class Pendaftaran
                     MySQLCmd.Dispose()
                     MySQLCmd.Parameters.Clear()
                     MessageBox.Show("Gagal update ke tabel nilai : " & ex.Message, "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Transaksi.Rollback()
+                    Exit Sub
                 End Try
 
                 'update data wali 
@@ -242,23 +249,31 @@ Partial Class Pendaftaran
                     MySQLCmd.Dispose()
                     MySQLCmd.Parameters.Clear()
                     MessageBox.Show("Gagal update ke tabel wali : " & ex.Message, "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Transaksi.Rollback()
+                    Exit Sub
                 End Try
 
                 'update data syarat
                 MySQLCmd.Parameters.Clear()
                 ' The quoted values come only from the fixed strings chosen from the checkboxes
-                ' above, never from typed text. This step has no Try of its own, so an error here
-                ' leaves the handler before the achievements are rewritten.
-                StrSQL = "Update syarat set kode_daftar = @kode_daftar, FotoCopyIjazah	 = '" _
-                        & CopyIjazah & "', FotoSiswa	= '" & SetFotoSiswa & "', BiayaDaftar	 = '" & SetBiayaDaftar & "'"
+                ' above, never from typed text.
+                Try
+                    StrSQL = "Update syarat set kode_daftar = @kode_daftar, FotoCopyIjazah	 = '" _
+                            & CopyIjazah & "', FotoSiswa	= '" & SetFotoSiswa & "', BiayaDaftar	 = '" & SetBiayaDaftar & "'"
 
-                StrSQL += ", FotoCopySKHUN = '" & FCopySKHUN & "', FotoCopyKK = '" & FCopyKK & "' where kode_daftar = @kode_daftar ;"
+                    StrSQL += ", FotoCopySKHUN = '" & FCopySKHUN & "', FotoCopyKK = '" & FCopyKK & "' where kode_daftar = @kode_daftar ;"
 
-                MySQLCmd.CommandText = StrSQL
-                MySQLCmd.Parameters.AddWithValue("@kode_daftar", txtKodePendaftaran.Text)
-                MySQLCmd.ExecuteNonQuery()
-                MySQLCmd.Parameters.Clear()
-                MySQLCmd.Dispose()
+                    MySQLCmd.CommandText = StrSQL
+                    MySQLCmd.Parameters.AddWithValue("@kode_daftar", txtKodePendaftaran.Text)
+                    MySQLCmd.ExecuteNonQuery()
+                    MySQLCmd.Parameters.Clear()
+                    MySQLCmd.Dispose()
+                Catch ex As Exception
+                    MySQLCmd.Parameters.Clear()
+                    MessageBox.Show("Gagal update ke tabel syarat : " & ex.Message, "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Transaksi.Rollback()
+                    Exit Sub
+                End Try
 
                 'update data prestasi
                 Try
@@ -304,7 +319,10 @@ Partial Class Pendaftaran
                 Catch ex As Exception
                     MySQLCmd.Parameters.Clear()
                     MessageBox.Show(ex.Message)
+                    Transaksi.Rollback()
+                    Exit Sub
                 End Try
+                Transaksi.Commit()
 
                 MessageBox.Show("Data siswa berhasil di update ! : " & txtNamaSiswa.Text, "Informasi !", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 IsiTabelSiswa()
@@ -450,8 +468,9 @@ Partial Class Pendaftaran
         LabelSMPAkhir.Text = "Asal SMP Siswa         : "
     End Sub
     Private Sub CopyKeCetakAwalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyKeCetakAwalToolStripMenuItem.Click
-        ' Requires a selected row in tabel_siswa. Column 0 is kode_daftar, 1 the student number, 2
-        ' the name and 7 the origin SMP.
+        ' Takes the selected row of tabel_siswa, and does nothing when none is selected. Column 0 is
+        ' kode_daftar, 1 the student number, 2 the name and 7 the origin SMP.
+        If tabel_siswa.SelectedItems.Count = 0 Then Exit Sub
         With tabel_siswa.SelectedItems(0)
             TxtAwalKdDaftar.Text = .SubItems(0).Text
             LabelNamaAwal.Text = "Nama Calon Siswa    : " & .SubItems(2).Text
@@ -461,6 +480,7 @@ Partial Class Pendaftaran
     End Sub
     Private Sub CopyKeCetakAkhirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyKeCetakAkhirToolStripMenuItem.Click
         ' Fills the last slot of the print range from the same columns as the first slot.
+        If tabel_siswa.SelectedItems.Count = 0 Then Exit Sub
         With tabel_siswa.SelectedItems(0)
             TxtAkhirKdDaftar.Text = .SubItems(0).Text
             LabelNamaAkhir.Text = "Nama Calon Siswa    : " & .SubItems(2).Text

@@ -27,6 +27,7 @@ Public Class Prestasi
             MySqlDr.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            MySqlDr.Close()
         End Try
     End Sub
 
@@ -75,6 +76,7 @@ Public Class Prestasi
             MySqlDr.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            MySqlDr.Close()
         End Try
     End Sub
 

@@ -98,6 +98,28 @@ Public Class PendaftaranTests
     End Sub
 
     <Fact>
+    Public Sub CodesKeepFourDigitsPast999()
+        Db.Execute("INSERT INTO siswa (kode_daftar, tahun_ajaran) VALUES ('KD-PSB-0999', 2010); INSERT INTO prestasi (kode_prestasi, kode_daftar) VALUES ('KD-PTS-0999', 'KD-PSB-0999')")
+        Dim f = Open()
+        Ui.Run(Sub() f.CmdTambah.PerformClick())
+        Assert.Equal("KD-PSB-1000 KD-PTS-1000", Ui.Run(Function() f.txtKodePendaftaran.Text & " " & f.TxtKdPrestasi.Text))
+    End Sub
+
+    <Fact>
+    Public Sub ACodeTakenMeanwhileWritesNothing()
+        Dim f = Open()
+        Ui.Run(Sub() FillNew(f, "1001", "Ani"))
+        ' Another desk saves its applicant under the same code first.
+        Db.Execute("INSERT INTO siswa (kode_daftar, nama, tahun_ajaran) VALUES ('KD-PSB-0001', 'Budi', 2010)")
+        Ui.Shown.Clear()
+        Ui.Run(Sub() f.CmdSimpan.PerformClick())
+        Assert.StartsWith("Peringatan !: Gagal simpan ke tabel siswa : ", Assert.Single(Ui.Shown))
+        For Each Table In {"nilai", "wali", "syarat", "prestasi"}
+            Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM " & Table))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub RegisterWritesEveryTable()
         Register("1001", "Ani")
         Assert.Equal({"Informasi !: Data siswa Ani tersimpan !"}, Ui.Shown)
@@ -153,6 +175,51 @@ Public Class PendaftaranTests
     End Sub
 
     <Fact>
+    Public Sub AStudentRemovedMeanwhileStillLoadsTheOtherTabs()
+        Register("1001", "Ani")
+        Dim f = Ui.Run(Function() Ui.Forms.Pendaftaran)
+        Db.Execute("DELETE FROM siswa")
+        Ui.Shown.Clear()
+        SelectStudent(f, "KD-PSB-0001")
+        Assert.Equal("80 Ayah Ani Juara Ani", Ui.Run(Function() f.txt_mtk.Text & " " & f.txt_ayah.Text & " " & f.TabelPrestasi.Items(0).SubItems(1).Text))
+        Assert.Empty(Ui.Shown)
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyGuardianOrAchievementColumnLeavesTheConnectionUsable()
+        Register("1001", "Ani")
+        Db.Execute("UPDATE wali SET pekerjaan_ayah = NULL; UPDATE prestasi SET Tingkat = NULL")
+        Dim f = Ui.Run(Function() Ui.Forms.Pendaftaran)
+        Ui.Shown.Clear()
+        SelectStudent(f, "KD-PSB-0001")
+        Ui.Run(Sub()
+                   Assert.True(f.CheckCopyIjazah.Checked)
+                   f.Combo_cari.Text = "Nama Siswa"
+                   f.txt_cari.Text = "Ani"
+                   Assert.Equal(1, f.tabel_siswa.Items.Count)
+               End Sub)
+        Assert.Equal(2, Ui.Shown.Count)
+        Assert.DoesNotContain(Ui.Shown, Function(m) m.Contains("DataReader"))
+    End Sub
+
+    <Fact>
+    Public Sub AListedRowWithAnEmptyColumnLeavesTheConnectionUsable()
+        Register("1001", "Ani")
+        Db.Execute("UPDATE siswa SET asal_SMP = NULL")
+        Ui.Shown.Clear()
+        Dim f = Open()
+        Ui.Run(Sub()
+                   f.Combo_cari.Text = "Nama Siswa"
+                   f.txt_cari.Text = "Ani"
+                   Ui.Forms.Menu_Utama.CmdPrestasi.Activate()
+                   Ui.Forms.Prestasi.ComboCari.Text = "Nama"
+                   Ui.Forms.Prestasi.TxtCari.Text = "Ani"
+               End Sub)
+        Assert.Equal(4, Ui.Shown.Count)
+        Assert.DoesNotContain(Ui.Shown, Function(m) m.Contains("DataReader") OrElse m.StartsWith("Unhandled"))
+    End Sub
+
+    <Fact>
     Public Sub LoadingAStudentKeepsItsBirthOrderWhateverWasShownBefore()
         Register("1001", "Budi", ubah:=Sub(f)
                                            f.txt_saudara.Text = "3"
@@ -188,6 +255,7 @@ Public Class PendaftaranTests
     Public Sub UpdateWritesTheChanges()
         Register("1001", "Ani")
         Dim f = Ui.Run(Function() Ui.Forms.Pendaftaran)
+        Db.Execute("UPDATE siswa SET tgl_daftar = '2011-07-01'")
         SelectStudent(f, "KD-PSB-0001")
         Ui.Run(Sub()
                    f.txtNamaSiswa.Text = "Ani Lestari"
@@ -196,9 +264,32 @@ Public Class PendaftaranTests
                    f.CmdUpdate.PerformClick()
                End Sub)
         Assert.Equal("Ani Lestari", Db.Scalar("SELECT nama FROM siswa"))
+        Assert.Equal(New Date(2011, 7, 1), Db.Scalar("SELECT tgl_daftar FROM siswa"))
         Assert.Equal(95, Db.Scalar("SELECT mtk FROM nilai"))
         Assert.Equal("Belum di bayar", Db.Scalar("SELECT BiayaDaftar FROM syarat"))
         Assert.Equal("KD-PTS-0001", Db.Scalar("SELECT kode_prestasi FROM prestasi WHERE kode_daftar = 'KD-PSB-0001'"))
+    End Sub
+
+    <Fact>
+    Public Sub AFailedUpdateChangesNoTable()
+        Register("1001", "Ani")
+        Dim f = Ui.Run(Function() Ui.Forms.Pendaftaran)
+        SelectStudent(f, "KD-PSB-0001")
+        Ui.Run(Sub()
+                   f.txtNamaSiswa.Text = "Ani Lestari"
+                   f.CmdTambahPrestasi.PerformClick()
+                   f.TxtNmPrestasi.Text = "Juara Catur"
+                   f.ComboTingkatPrestasi.Text = "Kota"
+                   f.TxtTahunPrestasi.Text = "2010"
+                   f.CmdSimpanPrestasi.PerformClick()
+               End Sub)
+        ' Another desk stores its achievement under the code just given to this one.
+        Db.Execute("INSERT INTO prestasi VALUES ('KD-PTS-0002', 'KD-PSB-0009', 'Juara Lari', 'Kota', 2010)")
+        Ui.Shown.Clear()
+        Ui.Run(Sub() f.CmdUpdate.PerformClick())
+        Assert.Contains("Duplicate entry", Assert.Single(Ui.Shown))
+        Assert.Equal("Ani", Db.Scalar("SELECT nama FROM siswa"))
+        Assert.Equal("KD-PTS-0001", Db.Scalar("SELECT GROUP_CONCAT(kode_prestasi) FROM prestasi WHERE kode_daftar = 'KD-PSB-0001'"))
     End Sub
 
     <Fact>
@@ -233,6 +324,7 @@ Public Class PendaftaranTests
     <InlineData("jurusan", "Harap Memilih Jurusan !")>
     <InlineData("pindahan", "Harap Mengisi Asal SMA Pindahan !")>
     <InlineData("nilai", "Harap Mengisi Nilai MTK !")>
+    <InlineData("rata2", "Harap melengkapi data nilai calon siswa !")>
     <InlineData("ibu", "Harap Nama Ibu !")>
     <InlineData("wali", "Harap Mengisi Nama Wali !")>
     Public Sub SimpanStopsAtTheFirstGap(ByVal gap As String, ByVal warning As String)
@@ -245,6 +337,7 @@ Public Class PendaftaranTests
                        Case "jurusan" : f.ComboJurusan.SelectedIndex = -1
                        Case "pindahan" : f.txtAsalSMAPindahan.Text = ""
                        Case "nilai" : f.txt_mtk.Text = "0"
+                       Case "rata2" : f.txt_rata2.Text = "abc"
                        Case "ibu" : f.txt_ibu.Text = ""
                        Case "wali" : f.opt_wali_ganti.Checked = True
                    End Select
@@ -298,6 +391,13 @@ Public Class PendaftaranTests
                    Ui.Settle(f.TimerBukaPindahan)
                End Sub)
         Assert.InRange(Ui.Run(Function() f.Panel_Pindahan.Location.X), 510, 515)
+        Ui.Run(Sub()
+                   f.TabMenu.ActiveTabPage = f.TabSyarat
+                   f.tabel_siswa.SelectedItems.Clear()
+                   f.CopyKeCetakAwalToolStripMenuItem.PerformClick()
+                   f.CopyKeCetakAkhirToolStripMenuItem.PerformClick()
+                   Assert.Equal("", f.TxtAwalKdDaftar.Text & f.TxtAkhirKdDaftar.Text)
+               End Sub)
         SelectStudent(f, "KD-PSB-0001")
         Ui.Run(Sub()
                    f.TabMenu.ActiveTabPage = f.TabSyarat
