@@ -191,9 +191,9 @@ Public Class Chart
         isi_Chart()
         GrafikJurusan()
 
-        If My.Settings.SetatusReload = True Then
+        If My.Settings.SetatusReload = True AndAlso My.Settings.IntervalReload > 0 Then
             ' The setting is in tenths of a second: 50 gives 5000 ms. Timer.Interval must be above
-            ' zero, so a saved 0 throws here.
+            ' zero, so a saved 0 leaves the timer off.
             TimerReloadChart.Interval = My.Settings.IntervalReload * 100
             TimerReloadChart.Start()
 

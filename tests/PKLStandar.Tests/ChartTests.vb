@@ -76,6 +76,15 @@ Public Class ChartTests
     End Sub
 
     <Fact>
+    Public Sub ASavedZeroIntervalOpensWithTheTimerOff()
+        PKL_Standar.My.MySettings.Default.SetatusReload = True
+        PKL_Standar.My.MySettings.Default.IntervalReload = 0
+        Dim f = Open()
+        Assert.False(Ui.Run(Function() f.TimerReloadChart.Enabled))
+        Assert.Empty(Ui.Shown)
+    End Sub
+
+    <Fact>
     Public Sub SetChartRefusesABadIntervalAndNoKeepsEverything()
         Dim f = Open()
         Ui.Answers.Enqueue(DialogResult.No)
