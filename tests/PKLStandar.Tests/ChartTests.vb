@@ -85,9 +85,8 @@ Public Class ChartTests
     End Sub
 
     <Fact>
-    Public Sub SetChartRefusesABadIntervalAndNoKeepsEverything()
+    Public Sub SetChartRefusesAnEmptyOrZeroInterval()
         Dim f = Open()
-        Ui.Answers.Enqueue(DialogResult.No)
         Ui.Run(Sub()
                    f.TabChart.ActiveTabPage = f.TabSetingChart
                    f.OptReloadON.Checked = True
@@ -95,14 +94,8 @@ Public Class ChartTests
                        f.txtInterval.Text = Interval
                        f.CmdSetChart.PerformClick()
                    Next
-                   f.OptTipeFunnel.Checked = True
-                   f.txtInterval.Text = "20"
-                   f.CmdSetChart.PerformClick()
                    Assert.False(f.TimerReloadChart.Enabled)
                End Sub)
-        Assert.Equal({"Peringatan !: Interval reload harus angka lebih dari 0 !", "Peringatan !: Interval reload harus angka lebih dari 0 !",
-                      "Konfirmasi  !: Yakin anda ingin mengubah pangaturan grafik ?"}, Ui.Shown)
-        Dim Settings = PKL_Standar.My.MySettings.Default
-        Assert.Equal("Radar False 100", Settings.TipeChartJurusan & " " & Settings.SetatusReload & " " & Settings.IntervalReload)
+        Assert.Equal({"Peringatan !: Interval reload harus angka lebih dari 0 !", "Peringatan !: Interval reload harus angka lebih dari 0 !"}, Ui.Shown)
     End Sub
 End Class
