@@ -120,6 +120,18 @@ Public Class PendaftaranTests
     End Sub
 
     <Fact>
+    Public Sub AnAchievementCodeTakenMeanwhileIsReported()
+        Dim f = Open()
+        Ui.Run(Sub() FillNew(f, "1001", "Ani"))
+        Db.Execute("INSERT INTO prestasi VALUES ('KD-PTS-0001', 'KD-PSB-0009', 'Juara Lari', 'Kota', 2010)")
+        Ui.Shown.Clear()
+        Ui.Run(Sub() f.CmdSimpan.PerformClick())
+        Assert.Equal("Informasi !: Data siswa Ani tersimpan !", Ui.Shown(0))
+        Assert.StartsWith("Peringatan !: Gagal simpan ke tabel prestasi : ", Ui.Shown(1))
+        Assert.Equal("KD-PSB-0002", Ui.Run(Function() f.txtKodePendaftaran.Text))
+    End Sub
+
+    <Fact>
     Public Sub RegisterWritesEveryTable()
         Register("1001", "Ani")
         Assert.Equal({"Informasi !: Data siswa Ani tersimpan !"}, Ui.Shown)
