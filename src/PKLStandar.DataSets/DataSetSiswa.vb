@@ -1,5 +1,5 @@
 '''<summary>
-'''Calon siswa (part 002's siswaTableAdapter): the typed DataSet its adapter fills and updates, holding the one table "siswa".
+'''Calon siswa (DataSetSiswaTableAdapters.siswaTableAdapter): the typed DataSet its adapter fills and updates, holding the one table "siswa".
 '''The adapter's table mapping names the columns as they come from the database.
 '''</summary>
 Public Class DataSetSiswa

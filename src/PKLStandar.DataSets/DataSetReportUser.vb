@@ -1,5 +1,5 @@
 '''<summary>
-'''User (the userTableAdapter of parts 005 and 006): the typed DataSet its adapter fills and updates, holding the one table "user".
+'''User (DataSetReportUserTableAdapters.userTableAdapter, in its own library and in the program): the typed DataSet its adapter fills and updates, holding the one table "user".
 '''The adapter's table mapping names the columns as they come from the database.
 '''</summary>
 Public Class DataSetReportUser

@@ -1,5 +1,5 @@
 '''<summary>
-'''Prestasi siswa (part 003's prestasiTableAdapter): the typed DataSet its adapter fills and updates, holding the one table "prestasi".
+'''Prestasi siswa (DataSetPrestasiTableAdapters.prestasiTableAdapter): the typed DataSet its adapter fills and updates, holding the one table "prestasi".
 '''The adapter's table mapping names the columns as they come from the database.
 '''</summary>
 Public Class DataSetPrestasi
