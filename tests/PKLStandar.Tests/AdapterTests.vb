@@ -1,6 +1,6 @@
 Imports PKL_Standar
 
-''' <summary>The TableAdapter parts, each called as the program's public API against the test database.</summary>
+''' <summary>The TableAdapter libraries, each called as the program's public API against the test database.</summary>
 Public Class AdapterTests
 
     Public Sub New()
@@ -45,18 +45,18 @@ Public Class AdapterTests
     End Sub
 
     ''' <summary>
-    ''' Parts 005 and 006 each hold a userTableAdapter under the same full name, so each is taken
-    ''' from its own assembly and called late-bound.
+    ''' The user TableAdapter library and the program each hold a userTableAdapter under the same
+    ''' full name, so each is taken from its own assembly and called late-bound.
     ''' </summary>
     <Fact>
-    Public Sub UserAdaptersOfBothPartsReadAndInsert()
+    Public Sub UserAdaptersOfLibraryAndProgramReadAndInsert()
         Const Name As String = "PKL_Standar.DataSetReportUserTableAdapters.userTableAdapter"
-        Dim Part005 As Object = Activator.CreateInstance(Reflection.Assembly.Load("PKLStandarDataSetReportUserTable").GetType(Name))
-        Dim Part006 As Object = Activator.CreateInstance(GetType(Menu_Utama).Assembly.GetType(Name))
-        Assert.Equal(1, Part005.Insert("USR-PSB-0002", "KASIR", "RAHASIA", "User Only", Nothing))
-        Assert.Equal(1, Part006.Insert("USR-PSB-0003", "TAMU", "TAMU", "User Only", Nothing))
+        Dim LibraryAdapter As Object = Activator.CreateInstance(Reflection.Assembly.Load("PKLStandar.DataSetReportUserTableAdapters").GetType(Name))
+        Dim ProgramAdapter As Object = Activator.CreateInstance(GetType(Menu_Utama).Assembly.GetType(Name))
+        Assert.Equal(1, LibraryAdapter.Insert("USR-PSB-0002", "KASIR", "RAHASIA", "User Only", Nothing))
+        Assert.Equal(1, ProgramAdapter.Insert("USR-PSB-0003", "TAMU", "TAMU", "User Only", Nothing))
         Dim Table As New DataSetReportUser.userDataTable
-        Assert.Equal(3, Part006.Fill(Table))
-        Assert.Equal({"ADMIN", "KASIR", "TAMU"}, CType(Part005.GetData(), DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("nama_user"))))
+        Assert.Equal(3, ProgramAdapter.Fill(Table))
+        Assert.Equal({"ADMIN", "KASIR", "TAMU"}, CType(LibraryAdapter.GetData(), DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("nama_user"))))
     End Sub
 End Class
