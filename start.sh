@@ -4,8 +4,8 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 database/setup.sh pendaftaran
-out=006_PKLStandar/src/bin/Debug/net48
-[ -f "$out/PKLStandar.exe" ] || dotnet build 006_PKLStandar/src/PKLStandar.vbproj
+out=src/PKLStandar/bin/Debug/net48
+[ -f "$out/PKLStandar.exe" ] || dotnet build src/PKLStandar/PKLStandar.vbproj
 # The Windows programs the Backup and connection screens start: stand-ins in stubs/ (see README).
 export PATH="$PWD/stubs/windows:$PWD/stubs/xampp:$PATH"
 cd "$out"
