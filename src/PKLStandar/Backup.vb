@@ -19,9 +19,9 @@ Public Class Backup
     End Sub
 
     Private Sub CmdBackupFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdBackupFolder.Click
-        Dim baryco As New FolderBrowserDialog
-        baryco.ShowDialog()
-        Me.TxtFolderBackup.Text = baryco.SelectedPath
+        Dim DialogFolder As New FolderBrowserDialog
+        DialogFolder.ShowDialog()
+        Me.TxtFolderBackup.Text = DialogFolder.SelectedPath
         ' A cancelled dialog gives an empty SelectedPath, so Backup is disabled again.
         If Me.TxtFolderBackup.Text <> "" Then
             Me.CmdBackup.Enabled = True
@@ -31,9 +31,9 @@ Public Class Backup
     End Sub
 
     Private Sub CmdFolderMySQL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdFolderMySQL.Click
-        Dim baryco As New FolderBrowserDialog
-        baryco.ShowDialog()
-        Me.TxtFolderDatabase.Text = baryco.SelectedPath
+        Dim DialogFolder As New FolderBrowserDialog
+        DialogFolder.ShowDialog()
+        Me.TxtFolderDatabase.Text = DialogFolder.SelectedPath
         If Me.TxtFolderDatabase.Text <> "" Then
             ' Restore is enabled only after a folder is picked here, even though Load has already
             ' filled this box.
@@ -67,15 +67,14 @@ Public Class Backup
                     .StartInfo.RedirectStandardOutput = True
                     .Start()
                 End With
-                Dim reverseweb As StreamWriter = cmdProc.StandardInput
-                Dim reverseweb2 As StreamReader = cmdProc.StandardOutput
+                Dim InputCmd As StreamWriter = cmdProc.StandardInput
                 ' The line goes to cmd's standard input so that cmd handles the "<" redirect.
                 ' Quotes are stripped from the path so it cannot close the surrounding quotes, and
                 ' the password follows -p with no space.
-                reverseweb.WriteLine("mysql -u " & My.Settings.DatabaseUser & " -p" & My.Settings.DatabasePass & " " & My.Settings.NamaDatabase & " < """ & Me.txtRestore.Text.Replace("""", "") & """")
+                InputCmd.WriteLine("mysql -u " & My.Settings.DatabaseUser & " -p" & My.Settings.DatabasePass & " " & My.Settings.NamaDatabase & " < """ & Me.txtRestore.Text.Replace("""", "") & """")
                 ' Closing standard input ends cmd after this one line; without it, WaitForExit
                 ' would block.
-                reverseweb.Close()
+                InputCmd.Close()
                 cmdProc.WaitForExit()
                 ' cmd ends with the exit code of mysql, its last command: not 0 is a failed import.
                 If cmdProc.ExitCode <> 0 Then MessageBox.Show("Restore database gagal ! Periksa file restore : " & Me.txtRestore.Text, "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -87,21 +86,21 @@ Public Class Backup
     End Sub
 
     Private Sub cmdPilihFileRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPilihFileRestore.Click
-        Dim nuhfil As New OpenFileDialog
-        nuhfil.Filter = "MySQL files (*.sql)|*.sql|All files (*.*)|*.*"
-        If nuhfil.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Me.txtRestore.Text = nuhfil.FileName
+        Dim DialogFile As New OpenFileDialog
+        DialogFile.Filter = "MySQL files (*.sql)|*.sql|All files (*.*)|*.*"
+        If DialogFile.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Me.txtRestore.Text = DialogFile.FileName
         End If
     End Sub
 
     Private Sub CmdBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdBackup.Click
         Try
-            Dim utara As String = "" & Me.TxtFolderDatabase.Text & "\bin\mysqldump.exe"
+            Dim FileMysqldump As String = "" & Me.TxtFolderDatabase.Text & "\bin\mysqldump.exe"
             ' Hour and minute are not zero-padded, so at 09:05 the name ends "_9-5.sql". "-p" is
             ' followed by a space, so mysqldump asks for the password in its own console.
-            Dim lala As String = "-u " & My.Settings.DatabaseUser & " -p " & My.Settings.NamaDatabase & " -r """ & Me.TxtFolderBackup.Text.Replace("""", "") & "\" & My.Settings.NamaDatabase & "_" & Format(Now, "ddMMyyyy") & "_" & Now.Hour.ToString & "-" & Now.Minute.ToString & ".sql"""
+            Dim Argumen As String = "-u " & My.Settings.DatabaseUser & " -p " & My.Settings.NamaDatabase & " -r """ & Me.TxtFolderBackup.Text.Replace("""", "") & "\" & My.Settings.NamaDatabase & "_" & Format(Now, "ddMMyyyy") & "_" & Now.Hour.ToString & "-" & Now.Minute.ToString & ".sql"""
             ' Process.Start returns at once, so nothing waits for or checks the dump.
-            System.Diagnostics.Process.Start(utara, lala)
+            System.Diagnostics.Process.Start(FileMysqldump, Argumen)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -109,16 +108,16 @@ Public Class Backup
     End Sub
 
     Private Sub txtSetingFolderXampp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSetingFolderXampp.Click
-        Dim ngalam As New FolderBrowserDialog
-        If ngalam.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Me.txtSetingFolderXampp.Text = ngalam.SelectedPath
+        Dim DialogFolder As New FolderBrowserDialog
+        If DialogFolder.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Me.txtSetingFolderXampp.Text = DialogFolder.SelectedPath
         End If
     End Sub
 
     Private Sub txtSetingFolderMySQL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSetingFolderMySQL.Click
-        Dim ngalam As New FolderBrowserDialog
-        If ngalam.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Me.txtSetingFolderMySQL.Text = ngalam.SelectedPath
+        Dim DialogFolder As New FolderBrowserDialog
+        If DialogFolder.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Me.txtSetingFolderMySQL.Text = DialogFolder.SelectedPath
         End If
     End Sub
 
