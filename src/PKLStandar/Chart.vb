@@ -12,21 +12,20 @@ Public Class Chart
     ''' </summary>
     Sub GrafikJurusan()
         MySQL.StrSQL = "select NamaJurusan from Jurusan"
-        Dim y As New MySqlDataAdapter(MySQL.StrSQL, MySQL.MySqlConn)
-        Dim dK As New DataSet
+        Dim AdapterJurusan As New MySqlDataAdapter(MySQL.StrSQL, MySQL.MySqlConn)
+        Dim DsJurusan As New DataSet
         Dim JmlData As Integer
-        Dim IndexAwal As Integer
 
         ' The shared MySqlCmd below is reused, so the adapter keeps its own command for this list.
-        y.Fill(dK, "jurusan")
+        AdapterJurusan.Fill(DsJurusan, "jurusan")
         JmlData = 0
 
         Chart_Jurusan.Series("Siswa Perjurusan").Points.Clear()
         TabelJurusan.Items.Clear()
         Dim jmlTotal As Integer
-        For i = 1 To dK.Tables(0).Rows.Count
+        For i = 1 To DsJurusan.Tables(0).Rows.Count
             ' JmlData is the zero-based row index, always one behind i.
-            Dim NamaJurusan As String = dK.Tables(0).Rows(JmlData).Item(0).ToString
+            Dim NamaJurusan As String = DsJurusan.Tables(0).Rows(JmlData).Item(0).ToString
             MySQL.MySqlCmd.CommandText = "select Count(Jurusan) as jml from siswa where siswa.jurusan = @jurusan"
             ' The shared command keeps parameters from earlier calls; clearing stops a second
             ' @jurusan being added.
@@ -52,8 +51,8 @@ Public Class Chart
             TabelJurusan.Items.Add(NamaJurusan).SubItems.Add(CStr(jmlTotal))
             JmlData += 1
         Next
-        y.Dispose()
-        dK.Dispose()
+        AdapterJurusan.Dispose()
+        DsJurusan.Dispose()
     End Sub
 
     ''' <summary>
