@@ -115,6 +115,6 @@ Partial Public Class Pendaftaran
         CmdUpdate.Enabled = False
         Aktif()
         txtNoInduk.Focus()
-        SwicthKode()
+        SwitchKode()
     End Sub
 End Class

@@ -202,7 +202,7 @@ Partial Public Class Pendaftaran
     ''' gives suffix 7, plus 1 is 8, padded to "KD-PSB-0008"; 10 becomes "0010".
     ''' </summary>
     Private Sub KodeOto()
-        Dim kode, akhir, kek As String
+        Dim kode, akhir, Nol As String
         Dim Tampung, pjg, pjg_kode As Integer
         Dim split() As String
         Dim ReadOK As Boolean
@@ -236,14 +236,14 @@ Partial Public Class Pendaftaran
                     akhir = split(UBound(split))
                     Tampung = akhir + 1
                     pjg = Tampung.ToString.Length
-                    ' kek gets 4 - length zeros, so the number is padded to four digits and 1000
+                    ' Nol gets 4 - length zeros, so the number is padded to four digits and 1000
                     ' still sorts above 0999.
                     pjg_kode = 4 - pjg
-                    kek = ""
+                    Nol = ""
                     For i = 1 To pjg_kode Step 1
-                        kek = kek & "0"
+                        Nol = Nol & "0"
                     Next
-                    Me.txtKodePendaftaran.Text = "KD-PSB-" & kek & Tampung
+                    Me.txtKodePendaftaran.Text = "KD-PSB-" & Nol & Tampung
                 End If
                 MySqlDr.Close()
             Else
@@ -258,7 +258,7 @@ Partial Public Class Pendaftaran
     ''' prefix. Example: highest "KD-PTS-0099" gives 100, padded to "KD-PTS-0100".
     ''' </summary>
     Private Sub KodePrestasi()
-        Dim kode, akhir, kek As String
+        Dim kode, akhir, Nol As String
         Dim Tampung, pjg, pjg_kode As Integer
         Dim split() As String
         Dim ReadOK As Boolean
@@ -287,11 +287,11 @@ Partial Public Class Pendaftaran
                     Tampung = akhir + 1
                     pjg = Tampung.ToString.Length
                     pjg_kode = 4 - pjg
-                    kek = ""
+                    Nol = ""
                     For i = 1 To pjg_kode Step 1
-                        kek = kek & "0"
+                        Nol = Nol & "0"
                     Next
-                    Me.TxtKdPrestasi.Text = "KD-PTS-" & kek & Tampung
+                    Me.TxtKdPrestasi.Text = "KD-PTS-" & Nol & Tampung
                 End If
                 MySqlDr.Close()
             Else
@@ -309,31 +309,31 @@ Partial Public Class Pendaftaran
     ''' </summary>
     Private Sub TempKodePrestasi()
         Dim Tampung, pjg, pjg_kode As Integer
-        Dim Akhir, kode, kek As String
-        Dim count As String
-        count = TabelPrestasi.Items(TabelPrestasi.Items.Count - 1).Text
-        Dim splitcount() As String
-        splitcount = count.Split("-")
-        Akhir = splitcount(UBound(splitcount))
+        Dim Akhir, Nol As String
+        Dim KodeTabel As String
+        KodeTabel = TabelPrestasi.Items(TabelPrestasi.Items.Count - 1).Text
+        Dim SplitTabel() As String
+        SplitTabel = KodeTabel.Split("-")
+        Akhir = SplitTabel(UBound(SplitTabel))
         Tampung = Akhir + 1
         pjg = Tampung.ToString.Length
         pjg_kode = 4 - pjg
-        kek = ""
+        Nol = ""
         For i = 1 To pjg_kode Step 1
-            kek = kek & "0"
+            Nol = Nol & "0"
         Next
-        Me.TxtKdPrestasi.Text = "KD-PTS-" & kek & Tampung
+        Me.TxtKdPrestasi.Text = "KD-PTS-" & Nol & Tampung
     End Sub
     ''' <summary>
     ''' Takes the higher of two suffixes: the highest code stored in prestasi and the last code in
     ''' TabelPrestasi. If the database is not lower it rebuilds from the database, otherwise it
-    ''' continues from the list. With an empty list KodeKonseling stays 0.
+    ''' continues from the list. With an empty list AkhirTabel stays 0.
     ''' </summary>
-    Private Sub SwicthKode()
-        Dim CountAkhir, akhirCount As String
-        Dim Akhir, KodeKonseling As Integer
-        Dim splitdata() As String
-        Dim splitcount() As String
+    Private Sub SwitchKode()
+        Dim KodeDatabase, KodeTabel As String
+        Dim Akhir, AkhirTabel As Integer
+        Dim SplitDatabase() As String
+        Dim SplitTabel() As String
 
         With MySqlCmd
             .CommandText = "Select Max(kode_prestasi) As Akhir from Prestasi"
@@ -345,11 +345,11 @@ Partial Public Class Pendaftaran
             MySqlDr = MySqlCmd.ExecuteReader
 
             If MySqlDr.Read Then
-                CountAkhir = MySqlDr("Akhir").ToString()
-                splitdata = CountAkhir.Split("-")
+                KodeDatabase = MySqlDr("Akhir").ToString()
+                SplitDatabase = KodeDatabase.Split("-")
                 ' The text suffix is converted to a number here, so "0012" compares as 12 and an
                 ' empty table (Max is NULL) as 0.
-                Akhir = Val(splitdata(UBound(splitdata)))
+                Akhir = Val(SplitDatabase(UBound(SplitDatabase)))
 
             End If
             MySqlDr.Close()
@@ -358,11 +358,11 @@ Partial Public Class Pendaftaran
         End Try
 
         If TabelPrestasi.Items.Count > 0 Then
-            akhirCount = TabelPrestasi.Items(TabelPrestasi.Items.Count - 1).Text
-            splitcount = akhirCount.Split("-")
-            KodeKonseling = splitcount(UBound(splitcount))
+            KodeTabel = TabelPrestasi.Items(TabelPrestasi.Items.Count - 1).Text
+            SplitTabel = KodeTabel.Split("-")
+            AkhirTabel = SplitTabel(UBound(SplitTabel))
         End If
-        If Akhir >= KodeKonseling Then
+        If Akhir >= AkhirTabel Then
             KodePrestasi()
         Else
             TempKodePrestasi()

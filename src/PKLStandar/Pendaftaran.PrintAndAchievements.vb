@@ -223,7 +223,7 @@ Partial Public Class Pendaftaran
     ''' The three inputs are cleared and Save is enabled. TxtKdPrestasi is not cleared here.
     ''' </summary>
     Private Sub CmdTambahPrestasi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdTambahPrestasi.Click
-        SwicthKode()
+        SwitchKode()
 
         TxtNmPrestasi.Enabled = True
         ComboTingkatPrestasi.Enabled = True

@@ -18,16 +18,16 @@ Partial Class Pendaftaran
         End If
     End Sub
     Private Sub CmdHapus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdHapus.Click
-        Dim IaMtTransaction As MySqlTransaction
+        Dim Transaksi As MySqlTransaction
 
         If MessageBox.Show("Hapus data siswa : " & txtNamaSiswa.Text, "Peringatan !", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
             Try
                 ' All five deletes share one transaction, so the applicant is removed from every
                 ' table or, after the rollback below, from none.
-                IaMtTransaction = MySQLConn.BeginTransaction
+                Transaksi = MySQLConn.BeginTransaction
                 With MySQLCmd
                     .Connection = MySQLConn
-                    .Transaction = IaMtTransaction
+                    .Transaction = Transaksi
                     ' MySQLCmd is shared across the form and may still hold parameters from an
                     ' earlier command.
                     .Parameters.Clear()
@@ -45,7 +45,7 @@ Partial Class Pendaftaran
                     .Parameters.Clear()
                 End With
 
-                IaMtTransaction.Commit()
+                Transaksi.Commit()
                 TabelPrestasi.Items.Clear()
                 IsiTabelSiswa()
                 KodeOto()
@@ -60,7 +60,7 @@ Partial Class Pendaftaran
             Catch ex As Exception
                 MessageBox.Show("Gagal hapus data error : " & ex.Message, "Error !", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' Nothing is rolled back when the transaction could not begin.
-                If IaMtTransaction IsNot Nothing Then IaMtTransaction.Rollback()
+                If Transaksi IsNot Nothing Then Transaksi.Rollback()
                 MySQLCmd.Parameters.Clear()
             End Try
         End If
@@ -290,8 +290,8 @@ Partial Class Pendaftaran
 
                     If TabelPrestasi.Items.Count > 0 Then
                         Dim baris As Integer
-                        Dim mo As Integer = 0
-                        ' baris counts 1 to Count only to set the number of passes, and mo is the
+                        Dim intItemCount As Integer = 0
+                        ' baris counts 1 to Count only to set the number of passes, and intItemCount is the
                         ' 0-based row index. In each row, the item text is kode_prestasi and
                         ' SubItems 1, 2 and 3 hold the name, level and year.
                         For baris = 1 To TabelPrestasi.Items.Count
@@ -301,18 +301,18 @@ Partial Class Pendaftaran
                                 .CommandText += ", @Nama_prestasi"
                                 .CommandText += ", @Tingkat"
                                 .CommandText += ", @Tahun) ;"
-                                .Parameters.AddWithValue("@kode_prestasi", TabelPrestasi.Items.Item(mo).Text)
+                                .Parameters.AddWithValue("@kode_prestasi", TabelPrestasi.Items.Item(intItemCount).Text)
                                 .Parameters.AddWithValue("@kode_daftar", txtKodePendaftaran.Text)
-                                .Parameters.AddWithValue("@Nama_prestasi", TabelPrestasi.Items.Item(mo).SubItems(1).Text)
-                                .Parameters.AddWithValue("@Tingkat", TabelPrestasi.Items.Item(mo).SubItems(2).Text)
-                                .Parameters.AddWithValue("@Tahun", TabelPrestasi.Items.Item(mo).SubItems(3).Text)
+                                .Parameters.AddWithValue("@Nama_prestasi", TabelPrestasi.Items.Item(intItemCount).SubItems(1).Text)
+                                .Parameters.AddWithValue("@Tingkat", TabelPrestasi.Items.Item(intItemCount).SubItems(2).Text)
+                                .Parameters.AddWithValue("@Tahun", TabelPrestasi.Items.Item(intItemCount).SubItems(3).Text)
                                 .Connection = MySQLConn
                                 .ExecuteNonQuery()
                                 ' The same parameter names are added again on the next row, so the
                                 ' collection must be emptied after each insert.
                                 .Parameters.Clear()
                             End With
-                            mo = mo + 1
+                            intItemCount = intItemCount + 1
                         Next
                         IsiPrestasi()
                     End If
@@ -337,8 +337,8 @@ Partial Class Pendaftaran
         End If
     End Sub
     Private Sub txt_anak_ke_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_anak_ke.KeyPress
-        ' Allows digits, backspace (Chr(8)) and the decimal point, and blocks every other key.
-        If (e.KeyChar >= "0" And e.KeyChar <= "9") Or e.KeyChar = Chr(8) Or e.KeyChar = "." Then
+        ' Allows digits, backspace and the decimal point, and blocks every other key.
+        If (e.KeyChar >= "0" And e.KeyChar <= "9") Or e.KeyChar = ControlChars.Back Or e.KeyChar = "." Then
             e.Handled = False
         Else
             e.Handled = True
@@ -370,7 +370,7 @@ Partial Class Pendaftaran
         End Try
     End Sub
     Private Sub txt_saudara_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_saudara.KeyPress
-        If (e.KeyChar >= "0" And e.KeyChar <= "9") Or e.KeyChar = Chr(8) Or e.KeyChar = "." Then
+        If (e.KeyChar >= "0" And e.KeyChar <= "9") Or e.KeyChar = ControlChars.Back Or e.KeyChar = "." Then
             e.Handled = False
         Else
             e.Handled = True
@@ -402,7 +402,7 @@ Partial Class Pendaftaran
     Private Sub txtNamaSiswa_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNamaSiswa.KeyPress
         ' This is the reverse of the numeric filters. Every key except a digit passes, so names
         ' cannot contain digits.
-        If e.KeyChar < "0" Or e.KeyChar > "9" Or e.KeyChar = Chr(8) Then
+        If e.KeyChar < "0" Or e.KeyChar > "9" Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -491,7 +491,7 @@ Partial Class Pendaftaran
     Private Sub txtTotalPenghasilanOrtu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTotalPenghasilanOrtu.KeyPress
         ' Unlike the other numeric fields, the decimal point is not allowed here, so income is
         ' typed as a whole number.
-        If (e.KeyChar >= "0" And e.KeyChar <= "9") Or e.KeyChar = Chr(8) Then
+        If (e.KeyChar >= "0" And e.KeyChar <= "9") Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
