@@ -280,7 +280,7 @@ Public Class Seting
         MySqlCmd.Parameters.Clear()
     End Sub
 
-    Private Sub TxtStdNilaiUN_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtPersenUjian.KeyPress
+    Private Sub TxtPersenUjian_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtPersenUjian.KeyPress
         If TxtPersenUjian.Text = "" And e.KeyChar = "0" Then
             e.Handled = False
         End If
@@ -293,7 +293,7 @@ Public Class Seting
     ''' This handler and txtPersenSeleksi_TextChanged keep the two weights summing to 100. For
     ''' example, typing 60 here sets the selection weight to 40.
     ''' </summary>
-    Private Sub TxtStdNilaiUN_TextChanged(sender As Object, e As EventArgs) Handles TxtPersenUjian.TextChanged
+    Private Sub TxtPersenUjian_TextChanged(sender As Object, e As EventArgs) Handles TxtPersenUjian.TextChanged
         Try
             ' Empty or non-numeric text makes the comparison throw, so clearing the box resets it
             ' to 0 and the partner to 100.
@@ -304,11 +304,11 @@ Public Class Seting
         Catch ex As Exception
             TxtPersenUjian.Text = 0
         End Try
-        Dim nu As Integer
-        Dim us As Integer = CInt(TxtPersenUjian.Text)
-        nu = 100 - us
+        Dim SisaPersen As Integer
+        Dim Persen As Integer = CInt(TxtPersenUjian.Text)
+        SisaPersen = 100 - Persen
         If TxtPersenUjian.Text <> "" Then
-            txtPersenSeleksi.Text = nu
+            txtPersenSeleksi.Text = SisaPersen
         End If
     End Sub
 
@@ -491,11 +491,11 @@ Public Class Seting
         Catch ex As Exception
             txtPersenSeleksi.Text = 0
         End Try
-        Dim nu, us As Integer
-        us = CInt(txtPersenSeleksi.Text)
-        nu = 100 - us
+        Dim SisaPersen, Persen As Integer
+        Persen = CInt(txtPersenSeleksi.Text)
+        SisaPersen = 100 - Persen
         If txtPersenSeleksi.Text <> "" Then
-            TxtPersenUjian.Text = nu
+            TxtPersenUjian.Text = SisaPersen
         End If
     End Sub
 
@@ -519,15 +519,15 @@ Public Class Seting
 
     Private Sub CmdSimpanInfo_Click(sender As Object, e As EventArgs) Handles CmdSimpanInfo.Click
         Dim logo As Byte()
-        Dim umstream As New System.IO.MemoryStream()
+        Dim StreamLogo As New System.IO.MemoryStream()
         Try
             ' With no image loaded this throws, and logo stays Nothing.
-            PictureBoxLogoSekolah.Image.Save(umstream, PictureBoxLogoSekolah.Image.RawFormat)
-            logo = umstream.ToArray
+            PictureBoxLogoSekolah.Image.Save(StreamLogo, PictureBoxLogoSekolah.Image.RawFormat)
+            logo = StreamLogo.ToArray
         Catch ex As Exception
             logo = Nothing
         End Try
-        umstream.Close()
+        StreamLogo.Close()
 
         Try
             With MySqlCmd
