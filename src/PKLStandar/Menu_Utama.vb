@@ -132,11 +132,11 @@ Public Class Menu_Utama
         User.Show()
     End Sub
 
-    Private Sub VistaBlack_ItemActivated(ByVal sender As Object, ByVal e As Qios.DevSuite.Components.QCompositeEventArgs) Handles TemaVistaBlack.ItemActivated
+    Private Sub TemaVistaBlack_ItemActivated(ByVal sender As Object, ByVal e As Qios.DevSuite.Components.QCompositeEventArgs) Handles TemaVistaBlack.ItemActivated
         MainSchemeManager.Global.CurrentTheme = "VistaBlack"
     End Sub
 
-    Private Sub Normal_ItemActivated(ByVal sender As Object, ByVal e As Qios.DevSuite.Components.QCompositeEventArgs) Handles TemaLunaBlue.ItemActivated
+    Private Sub TemaLunaBlue_ItemActivated(ByVal sender As Object, ByVal e As Qios.DevSuite.Components.QCompositeEventArgs) Handles TemaLunaBlue.ItemActivated
         MainSchemeManager.Global.CurrentTheme = "LunaBlue"
     End Sub
 
@@ -163,7 +163,7 @@ Public Class Menu_Utama
         End If
     End Sub
 
-    Private Sub Silver_ItemActivated(ByVal sender As Object, ByVal e As Qios.DevSuite.Components.QCompositeEventArgs) Handles TemaSilver.ItemActivated
+    Private Sub TemaSilver_ItemActivated(ByVal sender As Object, ByVal e As Qios.DevSuite.Components.QCompositeEventArgs) Handles TemaSilver.ItemActivated
         MainSchemeManager.Global.CurrentTheme = "LunaSilver"
     End Sub
 
@@ -204,8 +204,8 @@ Public Class Menu_Utama
                                     If MessageBox.Show("Apache & MySQL error buka XAMPP Control Panel Sekarang ?", "Informasi !", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
                                         Try
                                             Process.Start(My.Settings.LokasiXAMPP & "\xampp-control.exe")
-                                        Catch ex10 As Exception
-                                            MessageBox.Show("Gagal membuka Xampp Control Panel " & ex10.Message, "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                        Catch ex1 As Exception
+                                            MessageBox.Show("Gagal membuka Xampp Control Panel " & ex1.Message, "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                         End Try
                                     End If
                                 End If
